@@ -22,6 +22,35 @@ Partial Public Class Form1
         InitializeComponent()
     End Sub
 
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+        myPort = IO.Ports.SerialPort.GetPortNames()
+        cmbCOM.Items.AddRange(myPort)
+        cmbCOM.Text = My.Settings.dynComPort
+        cmbBaud.Text = My.Settings.dynBaudrate
+
+        InitFields.SetValueDefault()
+        InitFields.SetFieldDefault()
+        InitFields.SetFieldColor(Color.Gray)
+        ' Nothing is unsaved yet, so the disconnected state is set without its EEPROM warning.
+        cmdSave.Enabled = False
+        cmdDisconnect_Click(sender, e)
+
+        ' The pages lie where the designer left them; each is shown in the page area.
+        For Each pan As Panel In {panConnection, panSettings, panDevice, panSetup, panSensors, panTest, panSystem, panControl, panExample}
+            pan.Location = panSystem.Location
+        Next
+        SelectMenu("Connection")
+        noEvent = False
+    End Sub
+
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If SerialPort1.IsOpen Then SerialPort1.Close()
+    End Sub
+
+    Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click, BeendenToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Finally lets the base form still dispose even when disposing the components throws.

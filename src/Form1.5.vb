@@ -361,6 +361,18 @@ Partial Public Class Form1
 
     '*** Subroutines ***
 
+    Public Sub Monitor(sText As String)
+        txtMonitor.AppendText(sText & vbCrLf)
+    End Sub
+
+    ''' <summary>
+    ''' Marks a change the device accepted but has not yet stored in EEPROM.
+    ''' </summary>
+    Private Sub Speichern()
+        cmdSave.ForeColor = Color.Blue
+        cmdSave.Enabled = True
+    End Sub
+
     Public Sub SelectMenu(menu As String)
         ' Every menu is turned black and every panel hidden, then only the named one is shown. An
         ' unrecognised name falls back to Connection.

@@ -9,6 +9,12 @@ Imports System.Drawing
 ''' </summary>
 Module Library
 
+    ' Framing characters of the serial protocol: ESC + command [+ ";" + value] + CR
+    Public Const ESC As String = Chr(27)
+    Public Const CR As String = Chr(13)
+    Public Const sESC As String = ESC
+    Public Const sCR As String = CR
+    Public Const sSEMIC As String = ";"
 
     ' General serial write on fix paraneters
     '========================================

@@ -34,7 +34,7 @@ Partial Public Class Form1
         Call Display()
     End Sub
 
-    Private Sub cmdDisplayRefreshLive_Click(sender As Object, e As EventArgs)
+    Private Sub cmdDisplayRefreshLive_Click(sender As Object, e As EventArgs) Handles cmdDisplayRefreshLive.Click
 
         bDisplaySelLive = bDisplaySelLive + 1
         If bDisplaySelLive = 4 Then bDisplaySelLive = 0
@@ -126,11 +126,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ConnectionToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ConnectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ConnectionToolStripMenuItem.Click
         menuConnection.PerformClick()
     End Sub
 
-    Private Sub menuConnection_Click(sender As Object, e As EventArgs)
+    Private Sub menuConnection_Click(sender As Object, e As EventArgs) Handles menuConnection.Click
 
         ' Selecting the active menu again does nothing unless boTasteRefresh requests a reload.
         ' The flag is cleared once used.
@@ -245,7 +245,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub cmdConnect_Click(sender As Object, e As EventArgs)
+    Private Sub cmdConnect_Click(sender As Object, e As EventArgs) Handles cmdConnect.Click
 
         labMessage.Text = ""
 
@@ -535,7 +535,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub cmdDisconnect_Click(sender As Object, e As EventArgs)
+    Private Sub cmdDisconnect_Click(sender As Object, e As EventArgs) Handles cmdDisconnect.Click
         ' An enabled cmdSave means changed settings are not yet in EEPROM. Cancel leaves the
         ' connection untouched.
         If cmdSave.Enabled = True Then
@@ -585,14 +585,14 @@ Partial Public Class Form1
         cmdDisplayClear.Enabled = False
     End Sub
 
-    Private Sub cmbCOM_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbCOM_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCOM.SelectedIndexChanged
         ' noEvent keeps programmatic list changes from overwriting the stored port and baud
         ' settings.
         If noEvent = True Then Exit Sub
         My.Settings.dynComPort = cmbCOM.Text
     End Sub
 
-    Private Sub cmbBaud_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbBaud_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBaud.SelectedIndexChanged
         If noEvent = True Then Exit Sub
         My.Settings.dynBaudrate = cmbBaud.Text
     End Sub

@@ -45,6 +45,113 @@ Module Ui
     End Function
 
     ''' <summary>
+    ''' The pseudo-terminal of each laminator stand-in that run.sh starts; NONE has nothing behind it.
+    ''' </summary>
+    Public Function Port(model As String) As String
+        Return "/dev/ttyUSB" & CStr(Array.IndexOf({"L201", "CL50", "LXS", "L006", "OLM", "X100", "", "", "", "NONE"}, model))
+    End Function
+
+    ''' <summary>
+    ''' What the stand-in behind the port received, one command a line.
+    ''' </summary>
+    Public Function Received(model As String) As String()
+        Dim log = IO.Path.Combine(Folder(model), "received.log")
+        Return If(IO.File.Exists(log), IO.File.ReadAllLines(log), New String() {})
+    End Function
+
+    Public Sub ForgetReceived(model As String)
+        IO.File.Delete(IO.Path.Combine(Folder(model), "received.log"))
+    End Sub
+
+    ''' <summary>
+    ''' Puts a file such as "card" or "jam" where the stand-in looks for it.
+    ''' </summary>
+    Public Sub Give(model As String, name As String)
+        IO.File.WriteAllText(IO.Path.Combine(Folder(model), name), "")
+    End Sub
+
+    Private Function Folder(model As String) As String
+        Return "/tmp/lamicontrol/" & IO.Path.GetFileName(Port(model))
+    End Function
+
+    ''' <summary>
+    ''' Opens the Connection page and connects to the stand-in of the model, as a user does.
+    ''' </summary>
+    Public Function Connect(model As String) As Form1
+        Dim f = Main()
+        f.menuConnection.PerformClick()
+        If f.cmdDisconnect.Enabled Then
+            Using New Answer(DialogResult.OK)
+                f.cmdDisconnect.PerformClick()
+            End Using
+        End If
+        f.cmbCOM.Text = Port(model)
+        f.cmdConnect.PerformClick()
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Runs an action once, after a while, inside whatever loop the program is running then.
+    ''' </summary>
+    Public Sub Later(milliseconds As Integer, action As Action)
+        Dim timer As New Timer With {.Interval = milliseconds}
+        AddHandler timer.Tick, Sub()
+                                   timer.Dispose()
+                                   action()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Holds the mouse button down on a control, or lets it go.
+    ''' </summary>
+    Public Sub Press(c As Control)
+        Mouse(c, "OnMouseDown")
+    End Sub
+
+    Public Sub Release(c As Control)
+        Mouse(c, "OnMouseUp")
+    End Sub
+
+    Private Sub Mouse(c As Control, name As String)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' While it lasts, answers each modal dialog that opens with the given result and keeps the
+    ''' message boxes' texts.
+    ''' </summary>
+    Public Class Answer
+        Implements IDisposable
+
+        Public ReadOnly Texts As New List(Of String)
+        Private ReadOnly Result As DialogResult
+        Private ReadOnly Ticker As New Timer With {.Interval = 100}
+
+        Public Sub New(result As DialogResult)
+            Me.Result = result
+            AddHandler Ticker.Tick, AddressOf Tick
+            Ticker.Start()
+        End Sub
+
+        Private Sub Tick(sender As Object, e As EventArgs)
+            For Each open As Form In Application.OpenForms
+                If open.Modal Then
+                    Dim text = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    Texts.Add(If(text Is Nothing, open.Text, CStr(text.GetValue(open))))
+                    open.DialogResult = Result
+                    Exit For
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Ticker.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>
     ''' Closes the window if it is open and starts a new one.
     ''' </summary>
     Public Function Fresh() As Form1

@@ -51,6 +51,14 @@ Partial Public Class Form1
         Me.Close()
     End Sub
 
+    Private Sub FirmwareUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FirmwareUpdateToolStripMenuItem.Click
+        Form5_FW.Show()
+    End Sub
+
+    Private Sub ParameterUploadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ParameterUploadToolStripMenuItem.Click
+        Parameterlist.ParameterUpload()
+    End Sub
+
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Finally lets the base form still dispose even when disposing the components throws.

@@ -27,6 +27,10 @@ Module Ui
                      Catch ex As Exception
                          failure = ex
                      Finally
+                         ' A failed test leaves no other window open for the next one.
+                         For Each open In Application.OpenForms.Cast(Of Form).Where(Function(o) o IsNot My.MyProject.Forms.Form1).ToList()
+                             open.Close()
+                         Next
                          done.Set()
                      End Try
                  End Sub)

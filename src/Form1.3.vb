@@ -597,11 +597,11 @@ Partial Public Class Form1
         My.Settings.dynBaudrate = cmbBaud.Text
     End Sub
 
-    Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click
         menuSetting.PerformClick()
     End Sub
 
-    Private Sub menuSetting_Click(sender As Object, e As EventArgs)
+    Private Sub menuSetting_Click(sender As Object, e As EventArgs) Handles menuSetting.Click
 
         If sMenuPosition = "Setting" And boTasteRefresh = False Then Exit Sub
 
@@ -665,7 +665,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub numTemperature_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numTemperature_ValueChanged(sender As Object, e As EventArgs) Handles numTemperature.ValueChanged
         If noEvent = True Then Exit Sub
         ' An empty reply counts as accepted. The value is then read back so the control shows what
         ' the device stored. If that differs, assigning it raises ValueChanged again and sends it
@@ -685,7 +685,7 @@ Partial Public Class Form1
         cmdExit.Focus()
     End Sub
 
-    Private Sub numLaminationSpeed_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numLaminationSpeed_ValueChanged(sender As Object, e As EventArgs) Handles numLaminationSpeed.ValueChanged
         If noEvent = True Then Exit Sub
         ' Same accept-and-read-back pattern as numTemperature_ValueChanged, without redrawing the
         ' display.

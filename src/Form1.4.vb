@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' value reads the setting back, so the control shows what the device stored. cmdSave turns
     ''' blue and enabled to mark an unsaved change.
     ''' </summary>
-    Private Sub numDelayHeatroller_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numDelayHeatroller_ValueChanged(sender As Object, e As EventArgs) Handles numDelayHeatroller.ValueChanged
         If Not noEvent Then
             If Library.SendCommand(ESC + "w99D;" & numDelayHeatroller.Value & CR, numDelayHeatroller) = "" Then
                 ' The reply string is converted implicitly to Decimal, so a non-numeric reply
@@ -28,7 +28,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same write, read-back and save-marking sequence as numDelayHeatroller_ValueChanged.
     ''' </summary>
-    Private Sub numCoolDownTime_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numCoolDownTime_ValueChanged(sender As Object, e As EventArgs) Handles numCoolDownTime.ValueChanged
         If Not noEvent Then
             If Library.SendCommand(ESC + "w99C;" & numCoolDownTime.Value & CR, numCoolDownTime) = "" Then
                 numCoolDownTime.Value = Library.SendCommand(ESC + "w99C" + CR, numCoolDownTime)
@@ -44,7 +44,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Sends the combo text as is and puts the read-back reply into Text.
     ''' </summary>
-    Private Sub cmbTransportSpeed_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbTransportSpeed_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTransportSpeed.SelectedIndexChanged
         If Not noEvent Then
             If Library.SendCommand(ESC + "w99H;" + cmbTransportSpeed.Text + CR, cmbTransportSpeed) = "" Then
                 cmbTransportSpeed.Text = Library.SendCommand(ESC + "w99H" + CR, cmbTransportSpeed)
@@ -57,7 +57,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub numLaminationLength_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numLaminationLength_ValueChanged(sender As Object, e As EventArgs) Handles numLaminationLength.ValueChanged
         If Not noEvent Then
             If Library.SendCommand(ESC + "w99L;" & numLaminationLength.Value & CR, numLaminationLength) = "" Then
                 numLaminationLength.Value = Library.SendCommand(ESC + "w99L" + CR, numLaminationLength)
@@ -70,7 +70,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub numFoilFurtherMove_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numFoilFurtherMove_ValueChanged(sender As Object, e As EventArgs) Handles numFoilFurtherMove.ValueChanged
         If Not noEvent Then
             If Library.SendCommand(ESC + "w99N;" & numFoilFurtherMove.Value & CR, numFoilFurtherMove) = "" Then
                 numFoilFurtherMove.Value = Library.SendCommand(ESC + "w99N" + CR, numFoilFurtherMove)
@@ -83,7 +83,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub numFoilPosition_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numFoilPosition_ValueChanged(sender As Object, e As EventArgs) Handles numFoilPosition.ValueChanged
         If Not noEvent Then
             If Library.SendCommand(ESC + "w99P;" & numFoilPosition.Value & CR, numFoilPosition) = "" Then
                 numFoilPosition.Value = Library.SendCommand(ESC + "w99P" + CR, numFoilPosition)
@@ -114,7 +114,7 @@ Partial Public Class Form1
     ''' Defaults reach the device only through the controls' change handlers, which do nothing while
     ''' noEvent is True.
     ''' </summary>
-    Private Sub cmdDefSettings_Click(sender As Object, e As EventArgs)
+    Private Sub cmdDefSettings_Click(sender As Object, e As EventArgs) Handles cmdDefSettings.Click
         numTemperature.Value = sDef_TEMPERATURE
         numLaminationSpeed.Value = sDef_LAMINATION_SPEED
         numDelayHeatroller.Value = sDef_DELAY_HEATROLLER
@@ -132,7 +132,7 @@ Partial Public Class Form1
     ''' input buffer is cleared on both sides of the write, so leftover bytes are not taken as the
     ''' reply to a later command.
     ''' </summary>
-    Private Sub cmdTestTransportSpeed_MouseDown(sender As Object, e As EventArgs)
+    Private Sub cmdTestTransportSpeed_MouseDown(sender As Object, e As EventArgs) Handles cmdTestTransportSpeed.MouseDown
         With SerialPort1
             .DiscardInBuffer()
             .Write(ESC + "w941;1" + CR)
@@ -142,7 +142,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub cmdTestTransportSpeed_MouseUp(sender As Object, e As EventArgs)
+    Private Sub cmdTestTransportSpeed_MouseUp(sender As Object, e As EventArgs) Handles cmdTestTransportSpeed.MouseUp
         With SerialPort1
             .DiscardInBuffer()
             .Write(ESC + "w941;0" + CR)
@@ -152,7 +152,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub cmdTestLaminateSpeed_MouseDown(sender As Object, e As EventArgs)
+    Private Sub cmdTestLaminateSpeed_MouseDown(sender As Object, e As EventArgs) Handles cmdTestLaminateSpeed.MouseDown
         With SerialPort1
             .DiscardInBuffer()
             .Write(ESC + "w942;1" + CR)
@@ -160,7 +160,7 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub cmdTestLaminateSpeed_MouseUp(sender As Object, e As EventArgs)
+    Private Sub cmdTestLaminateSpeed_MouseUp(sender As Object, e As EventArgs) Handles cmdTestLaminateSpeed.MouseUp
         With SerialPort1
             .DiscardInBuffer()
             .Write(ESC + "w942;0" + CR)
@@ -174,7 +174,7 @@ Partial Public Class Form1
         menuDevice.PerformClick()
     End Sub
 
-    Private Sub menuDevice_Click(sender As Object, e As EventArgs)
+    Private Sub menuDevice_Click(sender As Object, e As EventArgs) Handles menuDevice.Click
         ' Only a refresh request reloads the Device page when it is already showing; otherwise a
         ' second click does nothing.
         If sMenuPosition = "Device" And Not boTasteRefresh Then Exit Sub
@@ -539,11 +539,11 @@ Partial Public Class Form1
 #End Region
 
 #Region "Eventhandler for Setup"
-    Private Sub SetupToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SetupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetupToolStripMenuItem.Click
         menuSetup.PerformClick()
     End Sub
 
-    Private Sub menuSetup_Click(sender As Object, e As EventArgs)
+    Private Sub menuSetup_Click(sender As Object, e As EventArgs) Handles menuSetup.Click
         ' Same early return and reload sequence as menuDevice_Click.
         If sMenuPosition = "Setup" And Not boTasteRefresh Then Exit Sub
         SelectMenu("Setup")
@@ -602,7 +602,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same write and read-back sequence as the timing fields, without a Monitor entry.
     ''' </summary>
-    Private Sub numTofPosition_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numTofPosition_ValueChanged(sender As Object, e As EventArgs) Handles numTofPosition.ValueChanged
         If Not noEvent Then
             If Library.SendCommand(ESC + "w921;" & numTofPosition.Value & CR, numTofPosition) = "" Then
                 numTofPosition.Value = Library.SendCommand(ESC + "w921" + CR, numTofPosition)
@@ -614,7 +614,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub numTofPosition2_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numTofPosition2_ValueChanged(sender As Object, e As EventArgs) Handles numTofPosition2.ValueChanged
         If Not noEvent Then
             If Library.SendCommand(ESC + "w922;" & numTofPosition2.Value & CR, numTofPosition2) = "" Then
                 numTofPosition2.Value = Library.SendCommand(ESC + "w922" + CR, numTofPosition2)
@@ -638,6 +638,148 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub numHeatingCycle_ValueChanged(sender As Object, e As EventArgs) Handles numHeatingCycle.ValueChanged
+        If Not noEvent Then
+            If Library.SendCommand(ESC + "w924;" & numHeatingCycle.Value & CR, numHeatingCycle) = "" Then
+                numHeatingCycle.Value = Library.SendCommand(ESC + "w924" + CR, numHeatingCycle)
+                Speichern()
+            End If
+            cmdExit.Focus()
+        End If
+    End Sub
+
+    Private Sub numHeatingOffset_ValueChanged(sender As Object, e As EventArgs) Handles numHeatingOffset.ValueChanged
+        If Not noEvent Then
+            If Library.SendCommand(ESC + "w925;" & numHeatingOffset.Value & CR, numHeatingOffset) = "" Then
+                numHeatingOffset.Value = Library.SendCommand(ESC + "w925" + CR, numHeatingOffset)
+                Speichern()
+            End If
+            cmdExit.Focus()
+        End If
+    End Sub
+
+    Private Sub numUrefStepperFP_ValueChanged(sender As Object, e As EventArgs) Handles numUrefStepperFP.ValueChanged
+        If Not noEvent Then
+            If Library.SendCommand(ESC + "w926;" & numUrefStepperFP.Value & CR, numUrefStepperFP) = "" Then
+                numUrefStepperFP.Value = Library.SendCommand(ESC + "w926" + CR, numUrefStepperFP)
+                Speichern()
+            End If
+            cmdExit.Focus()
+        End If
+    End Sub
+
+    Private Sub numUrefStepperHP_ValueChanged(sender As Object, e As EventArgs) Handles numUrefStepperHP.ValueChanged
+        If Not noEvent Then
+            If Library.SendCommand(ESC + "w927;" & numUrefStepperHP.Value & CR, numUrefStepperHP) = "" Then
+                numUrefStepperHP.Value = Library.SendCommand(ESC + "w927" + CR, numUrefStepperHP)
+                Speichern()
+            End If
+            cmdExit.Focus()
+        End If
+    End Sub
+
+    Private Sub numUrefAufwickler_ValueChanged(sender As Object, e As EventArgs) Handles numUrefAufwickler.ValueChanged
+        If Not noEvent Then
+            If Library.SendCommand(ESC + "w928;" & numUrefAufwickler.Value & CR, numUrefAufwickler) = "" Then
+                numUrefAufwickler.Value = Library.SendCommand(ESC + "w928" + CR, numUrefAufwickler)
+                Speichern()
+            End If
+            cmdExit.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each Default button sets its control's default; the control's change handler sends it.
+    ''' </summary>
+    Private Sub cmdDefTofPosition_Click(sender As Object, e As EventArgs) Handles cmdDefTofPosition.Click
+        numTofPosition.Value = sDef_TOF_POSITION
+    End Sub
+
+    Private Sub cmdDefTofPosition2_Click(sender As Object, e As EventArgs) Handles cmdDefTofPosition2.Click
+        numTofPosition2.Value = sDef_TOF_POSITION2
+    End Sub
+
+    Private Sub cmdDefLamiLengthCorr_Click(sender As Object, e As EventArgs) Handles cmdDefLamiLengthCorr.Click
+        numLamiLengthCorr.Value = sDef_LAMI_LENGTH_CORR
+    End Sub
+
+    Private Sub cmdDefHeatingCycle_Click(sender As Object, e As EventArgs) Handles cmdDefHeatingCycle.Click
+        numHeatingCycle.Value = HEATING_CYCLE
+    End Sub
+
+    Private Sub cmdDefHeatingOffset_Click(sender As Object, e As EventArgs) Handles cmdDefHeatingOffset.Click
+        numHeatingOffset.Value = HEATING_OFFSET
+    End Sub
+
+    Private Sub cmdDefUrefStepperFP_Click(sender As Object, e As EventArgs) Handles cmdDefUrefStepperFP.Click
+        numUrefStepperFP.Value = T_STEPPER_FP
+    End Sub
+
+    Private Sub cmdDefUrefStepperHP_Click(sender As Object, e As EventArgs) Handles cmdDefUrefStepperHP.Click
+        numUrefStepperHP.Value = T_STEPPER_HP
+    End Sub
+
+    Private Sub cmdDefUrefAufwickler_Click(sender As Object, e As EventArgs) Handles cmdDefUrefAufwickler.Click
+        numUrefAufwickler.Value = T_AUFWICKLER
+    End Sub
+
+    ''' <summary>
+    ''' A test button runs its motor while held: ";1" on press, ";0" on release, as
+    ''' cmdTestTransportSpeed does.
+    ''' </summary>
+    Private Sub cmdHeldTest_MouseDown(sender As Object, e As EventArgs) Handles cmdSupTestStepperFP.MouseDown, cmdSupTestStepperHP.MouseDown, cmdSupTestDC.MouseDown
+        HeldTest(sender, "1")
+    End Sub
+
+    Private Sub cmdHeldTest_MouseUp(sender As Object, e As EventArgs) Handles cmdSupTestStepperFP.MouseUp, cmdSupTestStepperHP.MouseUp, cmdSupTestDC.MouseUp
+        HeldTest(sender, "0")
+    End Sub
+
+    Private Sub HeldTest(button As Object, sState As String)
+        ' w944 runs the stepper at full power, w945 at half power, w943 the DC motor.
+        Dim sCode As String = "w943"
+        If button Is cmdSupTestStepperFP Then sCode = "w944"
+        If button Is cmdSupTestStepperHP Then sCode = "w945"
+        With SerialPort1
+            .DiscardInBuffer()
+            .Write(ESC + sCode + ";" + sState + CR)
+            .DiscardInBuffer()
+        End With
+    End Sub
+
+#End Region
+
+#Region "Eventhandler for Save, Refresh and Reset"
+    ''' <summary>
+    ''' w950 stores the device's settings in its EEPROM; nothing is unsaved afterwards.
+    ''' </summary>
+    Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
+        If Library.SendCommand(ESC + "w950" + CR, cmdSave) = "" Then
+            Monitor("<esc>w950<cr>")
+            cmdSave.Enabled = False
+        End If
+        cmdExit.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Reloads the page that is showing: each page's menu item is named "menu" + its position.
+    ''' </summary>
+    Private Sub cmdRefresh_Click(sender As Object, e As EventArgs) Handles cmdRefresh.Click
+        boTasteRefresh = True
+        CType(MenuStrip1.Items("menu" + sMenuPosition), ToolStripMenuItem).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' w940 resets the device, which takes its settings from the EEPROM again, so the page is
+    ''' reloaded and no change is left unsaved.
+    ''' </summary>
+    Private Sub cmdReset_Click(sender As Object, e As EventArgs) Handles cmdReset.Click
+        Library.SendCommand_1(ESC + "w940" + CR)
+        Monitor("<esc>w940<cr>")
+        cmdSave.Enabled = False
+        cmdRefresh.PerformClick()
+    End Sub
 #End Region
 
 End Class
+

@@ -120,6 +120,8 @@ Module Ui
     Private Sub Mouse(c As Control, name As String)
         GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
             Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        ' A hand on the mouse takes a moment before it does anything else.
+        System.Threading.Thread.Sleep(100)
     End Sub
 
     ''' <summary>

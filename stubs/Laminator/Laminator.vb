@@ -20,10 +20,14 @@ Module Laminator
     Private L201Family As Boolean
     Private L006Family As Boolean
     Private DefaultTag As String
-    ' The working copy of the settings, by the code that reads and writes each one.
+    ' The working copy of the settings, by the code that reads and writes each one, and the copy
+    ' in the EEPROM, which SAVE writes and RESET reads back.
     Private ReadOnly Values As New Dictionary(Of String, String)
+    Private Eeprom As Dictionary(Of String, String)
+    Private Const SAVE As String = "w950"
+    Private Const RESET As String = "w940"
     ' Motors that run while a button is held.
-    Private ReadOnly Held As New List(Of String) From {"w941", "w942", "w943"}
+    Private ReadOnly Held As New List(Of String) From {"w941", "w942", "w943", "w944", "w945"}
     Private ReadOnly Running As New HashSet(Of String)
 
     ' The card run: Idle, GotIt, Lami, InPos (held at the front until E), Eject.
@@ -48,6 +52,7 @@ Module Laminator
         L006Family = Model = "L006" Or Model = "OLM"
         DefaultTag = If(L006Family, "7000", If(Model = "CL50", "6020", If(Model = "LXS", "6400", "6000")))
         SetDefaults()
+        Eeprom = New Dictionary(Of String, String)(Values)
         Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, CInt(args(1)))
         listener.Start()
         Do
@@ -157,6 +162,17 @@ Module Laminator
             Case "E"
                 If Phase = "InPos" Then SetPhase("Eject")
                 Return ""
+            Case SAVE
+                Eeprom = New Dictionary(Of String, String)(Values)
+                Return ""
+            Case RESET
+                For Each key In Eeprom.Keys
+                    Values(key) = Eeprom(key)
+                Next
+                Running.Clear()
+                Jammed = False
+                Phase = "Idle"
+                Return ""
             Case "RB" : NextDoubleSided = True : Return ""
             Case "RC" : NextCleaning = True : Return ""
             Case "RN"
@@ -210,6 +226,7 @@ Module Laminator
                 SetPhase("Lami")
             ElseIf Phase = "Lami" And elapsed >= If(NextDoubleSided, 2, 1) * PHASE_MS Then
                 Values("w964") = CStr(CInt(Values("w964")) + 1)
+                Eeprom("w964") = Values("w964")
                 If Values("K02") = "0" Then Patch = 1 - Patch
                 SetPhase(If(Not L006Family And Values("K04") = "1", "InPos", "Eject"))
             ElseIf Phase = "Eject" And elapsed >= PHASE_MS Then

@@ -727,19 +727,24 @@ Partial Public Class Form1
     ''' A test button runs its motor while held: ";1" on press, ";0" on release, as
     ''' cmdTestTransportSpeed does.
     ''' </summary>
-    Private Sub cmdHeldTest_MouseDown(sender As Object, e As EventArgs) Handles cmdSupTestStepperFP.MouseDown, cmdSupTestStepperHP.MouseDown, cmdSupTestDC.MouseDown
+    Private Sub cmdHeldTest_MouseDown(sender As Object, e As EventArgs) Handles cmdSupTestStepperFP.MouseDown, cmdSupTestStepperHP.MouseDown, cmdSupTestDC.MouseDown,
+            cmdTestStepperFP.MouseDown, cmdTestStepperHP.MouseDown, cmdTestDCfeeder.MouseDown, cmdTestFlipperTransport.MouseDown
         HeldTest(sender, "1")
     End Sub
 
-    Private Sub cmdHeldTest_MouseUp(sender As Object, e As EventArgs) Handles cmdSupTestStepperFP.MouseUp, cmdSupTestStepperHP.MouseUp, cmdSupTestDC.MouseUp
+    Private Sub cmdHeldTest_MouseUp(sender As Object, e As EventArgs) Handles cmdSupTestStepperFP.MouseUp, cmdSupTestStepperHP.MouseUp, cmdSupTestDC.MouseUp,
+            cmdTestStepperFP.MouseUp, cmdTestStepperHP.MouseUp, cmdTestDCfeeder.MouseUp, cmdTestFlipperTransport.MouseUp
         HeldTest(sender, "0")
     End Sub
 
     Private Sub HeldTest(button As Object, sState As String)
-        ' w944 runs the stepper at full power, w945 at half power, w943 the DC motor.
+        ' w944 runs the stepper at full power, w945 at half power, w943 the DC motor, w946 the
+        ' feeder and w947 the flipper's transport.
         Dim sCode As String = "w943"
-        If button Is cmdSupTestStepperFP Then sCode = "w944"
-        If button Is cmdSupTestStepperHP Then sCode = "w945"
+        If button Is cmdSupTestStepperFP Or button Is cmdTestStepperFP Then sCode = "w944"
+        If button Is cmdSupTestStepperHP Or button Is cmdTestStepperHP Then sCode = "w945"
+        If button Is cmdTestDCfeeder Then sCode = "w946"
+        If button Is cmdTestFlipperTransport Then sCode = "w947"
         With SerialPort1
             .DiscardInBuffer()
             .Write(ESC + sCode + ";" + sState + CR)
@@ -747,6 +752,280 @@ Partial Public Class Form1
         End With
     End Sub
 
+#End Region
+
+#Region "Eventhandler for Sensors"
+    Private Sub SensorsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SensorsToolStripMenuItem.Click
+        menuSensors.PerformClick()
+    End Sub
+
+    Private Sub menuSensors_Click(sender As Object, e As EventArgs) Handles menuSensors.Click
+        ' Same early return and reload sequence as menuSetup_Click.
+        If sMenuPosition = "Sensors" And Not boTasteRefresh Then Exit Sub
+        SelectMenu("Sensors")
+        labMessage.Text = ""
+        Display()
+        boTasteRefresh = False
+
+        noEvent = True
+
+        SetFieldColor(Color.Gray)
+        SetFieldDefault()
+        Application.DoEvents()
+        Thread.Sleep(500)
+        SetFieldColor(Color.Black)
+
+        Try
+            ReadSensor("w931", numUrefTSensorLS1, txtRSensorLS1, sUrefSensorLS1, sUrefTSensorLS1, sUrefRSensorLS1)
+            ReadSensor("w932", numUrefTSensorLS2, txtRSensorLS2, sUrefSensorLS2, sUrefTSensorLS2, sUrefRSensorLS2)
+            ReadSensor("w933", numUrefTSensorLS3, txtRSensorLS3, sUrefSensorLS3, sUrefTSensorLS3, sUrefRSensorLS3)
+            ReadSensor("w934", numUrefTSensorINDEX, txtRSensorINDEX, sUrefSensorINDEX, sUrefTSensorINDEX, sUrefRSensorINDEX)
+        Catch ex As Exception
+            labMessage.ForeColor = Color.Red : labMessage.Text = "+++ one or more parameter not in valid area +++"
+        End Try
+        ReadSensorStatus()
+
+        noEvent = False
+    End Sub
+
+    ''' <summary>
+    ''' A light barrier answers "transmitter receiver": the transmitter value goes to its numUrefTSensor
+    ''' control, the receiver reading to its txtRSensor box. A missing answer leaves both as they are.
+    ''' </summary>
+    Private Sub ReadSensor(sCode As String, num As NumericUpDown, txt As TextBox, ByRef sReply As String, ByRef decT As Decimal, ByRef decR As Decimal)
+        sReply = Library.SendCommand(ESC + sCode + CR, num)
+        If sReply = "?" Then Exit Sub
+        decT = CDec(Split(sReply)(0))
+        decR = CDec(Split(sReply)(1))
+        num.Value = decT
+        txt.Text = CStr(decR)
+    End Sub
+
+    ''' <summary>
+    ''' The eight characters of the w930 answer are the status bits of the sensors 1 to 8.
+    ''' </summary>
+    Private Sub ReadSensorStatus()
+        sSensorStatus = Library.SendCommand_1(ESC + "w930" + CR)
+        Dim radios() As RadioButton = {radStaSensor1, radStaSensor2, radStaSensor3, radStaSensor4, radStaSensor5, radStaSensor6, radStaSensor7, radStaSensor8}
+        For i = 0 To 7
+            radios(i).Checked = Mid(sSensorStatus, i + 1, 1) = "1"
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The status radio shows the device's bit; a click on it does not change it.
+    ''' </summary>
+    Private Sub radStaSensor2_CheckedChanged(sender As Object, e As EventArgs) Handles radStaSensor2.CheckedChanged
+        radStaSensor2.Checked = Mid(sSensorStatus, 2, 1) = "1"
+    End Sub
+
+    ''' <summary>
+    ''' A new transmitter value is sent, then the light barrier is read again.
+    ''' </summary>
+    Private Sub numUrefTSensorLS1_ValueChanged(sender As Object, e As EventArgs) Handles numUrefTSensorLS1.ValueChanged
+        If Not noEvent AndAlso Library.SendCommand(ESC + "w931;" & numUrefTSensorLS1.Value & CR, numUrefTSensorLS1) = "" Then
+            cmdGoSensorLS1.PerformClick()
+            Speichern()
+        End If
+    End Sub
+
+    Private Sub numUrefTSensorLS2_ValueChanged(sender As Object, e As EventArgs) Handles numUrefTSensorLS2.ValueChanged
+        If Not noEvent AndAlso Library.SendCommand(ESC + "w932;" & numUrefTSensorLS2.Value & CR, numUrefTSensorLS2) = "" Then
+            cmdGoSensorLS2.PerformClick()
+            Speichern()
+        End If
+    End Sub
+
+    Private Sub numUrefTSensorLS3_ValueChanged(sender As Object, e As EventArgs) Handles numUrefTSensorLS3.ValueChanged
+        If Not noEvent AndAlso Library.SendCommand(ESC + "w933;" & numUrefTSensorLS3.Value & CR, numUrefTSensorLS3) = "" Then
+            cmdGoSensorLS3.PerformClick()
+            Speichern()
+        End If
+    End Sub
+
+    Private Sub numUrefTSensorINDEX_ValueChanged(sender As Object, e As EventArgs) Handles numUrefTSensorINDEX.ValueChanged
+        If Not noEvent AndAlso Library.SendCommand(ESC + "w934;" & numUrefTSensorINDEX.Value & CR, numUrefTSensorINDEX) = "" Then
+            cmdGoSensorINDEX.PerformClick()
+            Speichern()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Go reads the light barrier and the status bits anew.
+    ''' </summary>
+    Private Sub cmdGoSensorLS1_Click(sender As Object, e As EventArgs) Handles cmdGoSensorLS1.Click
+        ReadSensor("w931", numUrefTSensorLS1, txtRSensorLS1, sUrefSensorLS1, sUrefTSensorLS1, sUrefRSensorLS1)
+        ReadSensorStatus()
+    End Sub
+
+    Private Sub cmdGoSensorLS2_Click(sender As Object, e As EventArgs) Handles cmdGoSensorLS2.Click
+        ReadSensor("w932", numUrefTSensorLS2, txtRSensorLS2, sUrefSensorLS2, sUrefTSensorLS2, sUrefRSensorLS2)
+        ReadSensorStatus()
+    End Sub
+
+    Private Sub cmdGoSensorLS3_Click(sender As Object, e As EventArgs) Handles cmdGoSensorLS3.Click
+        ReadSensor("w933", numUrefTSensorLS3, txtRSensorLS3, sUrefSensorLS3, sUrefTSensorLS3, sUrefRSensorLS3)
+        ReadSensorStatus()
+    End Sub
+
+    Private Sub cmdGoSensorINDEX_Click(sender As Object, e As EventArgs) Handles cmdGoSensorINDEX.Click
+        ReadSensor("w934", numUrefTSensorINDEX, txtRSensorINDEX, sUrefSensorINDEX, sUrefTSensorINDEX, sUrefRSensorINDEX)
+        ReadSensorStatus()
+    End Sub
+#End Region
+
+#Region "Eventhandler for Test"
+    Private Sub TestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestToolStripMenuItem.Click
+        menuTest.PerformClick()
+    End Sub
+
+    Private Sub menuTest_Click(sender As Object, e As EventArgs) Handles menuTest.Click
+        If sMenuPosition = "Test" And Not boTasteRefresh Then Exit Sub
+        SelectMenu("Test")
+        labMessage.Text = ""
+        Display()
+        boTasteRefresh = False
+    End Sub
+
+    ''' <summary>
+    ''' w948 turns the flipper to 0 or 180 degrees.
+    ''' </summary>
+    Private Sub cmdTestFlipper_Click(sender As Object, e As EventArgs) Handles cmdTestFlipperHome.Click, cmdTestFlipperRotate.Click
+        Dim sAngle As String = If(sender Is cmdTestFlipperRotate, "180", "0")
+        If Library.SendCommand(ESC + "w948;" + sAngle + CR, sender) = "" Then Monitor("<esc>w948;" + sAngle + "<cr>")
+    End Sub
+#End Region
+
+#Region "Eventhandler for System"
+    Private Sub SystemToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SystemToolStripMenuItem.Click
+        menuSystem.PerformClick()
+    End Sub
+
+    Private Sub menuSystem_Click(sender As Object, e As EventArgs) Handles menuSystem.Click
+        If sMenuPosition = "System" And Not boTasteRefresh Then Exit Sub
+        SelectMenu("System")
+        labMessage.Text = ""
+        Display()
+        boTasteRefresh = False
+
+        noEvent = True
+
+        SetFieldColor(Color.Gray)
+        SetFieldDefault()
+        Application.DoEvents()
+        Thread.Sleep(500)
+        SetFieldColor(Color.Black)
+
+        ' "+" marks a present macro or setup, and an erased EEPROM.
+        sStatusMakro = Library.SendCommand(ESC + "w951" + CR, chkMakro)
+        sStatusSetup = Library.SendCommand(ESC + "w952" + CR, chkSetup)
+        sStatusEEPROM = Library.SendCommand(ESC + "w953" + CR, chkEEPROM)
+        chkMakro.Checked = sStatusMakro = "+"
+        chkSetup.Checked = sStatusSetup = "+"
+        chkEEPROM.Checked = sStatusEEPROM = "+"
+        txtTypeBoard.Text = Library.SendCommand(ESC + "y8a" + CR, txtTypeBoard)
+        sStatusTypenschild = Library.SendCommand(ESC + "y8b" + CR, txtTypeDevice)
+        txtTypeDevice.Text = sStatusTypenschild
+
+        sCtrPowerOn = Library.SendCommand(ESC + "w961" + CR, txtCtrPowerOn)
+        sCtrBSZ = Library.SendCommand(ESC + "w962" + CR, txtCtrBSZ)
+        sCtrRetract = Library.SendCommand(ESC + "w963" + CR, txtCtrRetract)
+        sCtrLaminate = Library.SendCommand(ESC + "w964" + CR, txtCtrLaminate)
+        sCtrErrLaminate = Library.SendCommand(ESC + "w965" + CR, txtCtrErrLaminate)
+        sCtrErrRFID1 = Library.SendCommand(ESC + "w966" + CR, txtCtrErrRFID1)
+        sCtrErrRFID2 = Library.SendCommand(ESC + "w967" + CR, txtCtrErrRFID2)
+        sCtrTest = Library.SendCommand(ESC + "w968" + CR, txtCtrTest)
+        txtCtrPowerOn.Text = sCtrPowerOn
+        txtCtrBSZ.Text = sCtrBSZ
+        txtCtrRetract.Text = sCtrRetract
+        txtCtrLaminate.Text = sCtrLaminate
+        txtCtrErrLaminate.Text = sCtrErrLaminate
+        txtCtrErrRFID1.Text = sCtrErrRFID1
+        txtCtrErrRFID2.Text = sCtrErrRFID2
+        txtCtrTest.Text = sCtrTest
+
+        sRFID_Modul = Library.SendCommand(ESC + "w959" + CR, chkRFID_Modul)
+        chkRFID_Modul.Checked = sRFID_Modul = "1"
+        txtAdrRDK1.Text = Library.SendCommand(ESC + "w956" + CR, txtAdrRDK1)
+        cmbFehlertoleranz.Text = Library.SendCommand(ESC + "w958" + CR, cmbFehlertoleranz)
+        ' The integrated flipper is an option of the L006 only; it is the flipper that w917 reports.
+        If _L006_VERSION Then
+            sFlipL006 = Library.SendCommand(ESC + "w917" + CR, chkFlipL006)
+            chkFlipL006.Checked = sFlipL006 = "1"
+        End If
+        Try
+            numTagKennung.Value = CDec(Library.SendCommand(ESC + "w957" + CR, numTagKennung))
+        Catch ex As Exception
+            labMessage.ForeColor = Color.Red : labMessage.Text = "+++ one or more parameter not in valid area +++"
+        End Try
+
+        noEvent = False
+    End Sub
+
+    Private Sub chkRFID_Modul_CheckedChanged(sender As Object, e As EventArgs) Handles chkRFID_Modul.CheckedChanged
+        If noEvent Then Exit Sub
+        If Library.SendCommand(ESC + "w959;" + If(chkRFID_Modul.Checked, "1", "0") + CR, chkRFID_Modul) = "" Then Speichern()
+    End Sub
+
+    Private Sub numTagKennung_ValueChanged(sender As Object, e As EventArgs) Handles numTagKennung.ValueChanged
+        If noEvent Then Exit Sub
+        If Library.SendCommand(ESC + "w957;" & numTagKennung.Value & CR, numTagKennung) = "" Then
+            numTagKennung.Value = Library.SendCommand(ESC + "w957" + CR, numTagKennung)
+            Speichern()
+        End If
+    End Sub
+
+    Private Sub cmbFehlertoleranz_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFehlertoleranz.SelectedIndexChanged
+        If noEvent Then Exit Sub
+        If Library.SendCommand(ESC + "w958;" + cmbFehlertoleranz.Text + CR, cmbFehlertoleranz) = "" Then Speichern()
+    End Sub
+
+    ''' <summary>
+    ''' Each EEPROM operation is logged in the model's log on the server, and the page is read again.
+    ''' w971 clears the macro, w972 the setup, w970 initialises the EEPROM, w974 and w975 set the
+    ''' counters 1-4 and 5-8 to zero.
+    ''' </summary>
+    Private Sub cmdClearMacro_Click(sender As Object, e As EventArgs) Handles cmdClearMacro.Click
+        SystemCommand("w971", "Clear Macro")
+    End Sub
+
+    Private Sub cmdClearSetup_Click(sender As Object, e As EventArgs) Handles cmdClearSetup.Click
+        SystemCommand("w972", "Clear Setup")
+    End Sub
+
+    Private Sub cmdInit_Click(sender As Object, e As EventArgs) Handles cmdInit.Click
+        SystemCommand("w970", "Init")
+    End Sub
+
+    Private Sub cmdINIT1_Click(sender As Object, e As EventArgs) Handles cmdINIT1.Click
+        SystemCommand("w974", "INIT counter 1-4")
+    End Sub
+
+    Private Sub cmdINIT2_Click(sender As Object, e As EventArgs) Handles cmdINIT2.Click
+        SystemCommand("w975", "INIT counter 5-8")
+    End Sub
+
+    Private Sub SystemCommand(sCode As String, sLogLine As String)
+        Library.SendCommand_1(ESC + sCode + CR)
+        Monitor("<esc>" + sCode + "<cr>")
+        UploadLineToLogfile(sLogLine)
+        boTasteRefresh = True
+        menuSystem.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' w973 clears the EEPROM, nameplate included: the server is made sure of first, and the line is
+    ''' logged with the nameplate from before the clear.
+    ''' </summary>
+    Private Sub cmdClearEEPROM_Click(sender As Object, e As EventArgs) Handles cmdClearEEPROM.Click
+        Ping_with_Restart()
+        Dim sTypeDevice_old As String = Library.SendCommand_1(ESC + "y8b" + CR)
+        Library.SendCommand_1(ESC + "w973" + CR)
+        Monitor("<esc>w973<cr>")
+        UploadLineToLogfile_(sTypeDevice_old, "Clear EEPROM")
+        boTasteRefresh = True
+        menuSystem.PerformClick()
+    End Sub
 #End Region
 
 #Region "Eventhandler for Save, Refresh and Reset"

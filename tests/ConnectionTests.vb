@@ -114,10 +114,7 @@ Public Class ConnectionTests
     <Fact>
     Public Sub DisplayPanel_LiveRefreshForTheAdministratorEndsOnTheFourthClick()
         Ui.Run(Sub()
-                   Dim f = Ui.Main()
-                   f.boPasswordAdmin = True
-                   f = Ui.Connect("L201")
-                   f.boPasswordAdmin = False
+                   Dim f = Ui.Connect("L201", admin:=True)
                    Assert.True(f.cmdDisplayRefreshLive.Enabled)
                    Dim colours As New List(Of Color)
                    Ui.Later(300, Sub()

@@ -53,62 +53,45 @@ Public Class PagesTests
                    Assert.False(f.menuSetup.Enabled)
                    f.SetupToolStripMenuItem.PerformClick()
                    Assert.False(f.panSetup.Visible)
-                   f.boPasswordService = True
-                   Try
-                       f = Ui.Connect("L006")
-                       f.SetupToolStripMenuItem.PerformClick()
-                       Assert.True(f.panSetup.Visible)
-                       Assert.Equal(116D, f.numTofPosition.Value)
-                       Assert.False(f.numTofPosition2.Enabled)
-                       Ui.ForgetReceived("L006")
-                       f.numHeatingCycle.Value = 800
-                       Assert.Equal({"<esc>w924;800<cr>", "<esc>w924<cr>"}, Ui.Received("L006"))
-                       Assert.True(f.cmdSave.Enabled)
-                       f.cmdRefresh.PerformClick()
-                       Assert.Equal(800D, f.numHeatingCycle.Value)
-                       f.cmdDefHeatingCycle.PerformClick()
-                       Assert.Equal(750D, f.numHeatingCycle.Value)
-                       Assert.Contains("<esc>w924;750<cr>", Ui.Received("L006"))
-                   Finally
-                       f.boPasswordService = False
-                   End Try
+                   f = Ui.Connect("L006", service:=True)
+                   f.SetupToolStripMenuItem.PerformClick()
+                   Assert.True(f.panSetup.Visible)
+                   Assert.Equal(116D, f.numTofPosition.Value)
+                   Assert.False(f.numTofPosition2.Enabled)
+                   Ui.ForgetReceived("L006")
+                   f.numHeatingCycle.Value = 800
+                   Assert.Equal({"<esc>w924;800<cr>", "<esc>w924<cr>"}, Ui.Received("L006"))
+                   Assert.True(f.cmdSave.Enabled)
+                   f.cmdRefresh.PerformClick()
+                   Assert.Equal(800D, f.numHeatingCycle.Value)
+                   f.cmdDefHeatingCycle.PerformClick()
+                   Assert.Equal(750D, f.numHeatingCycle.Value)
+                   Assert.Contains("<esc>w924;750<cr>", Ui.Received("L006"))
                End Sub)
     End Sub
 
     <Fact>
     Public Sub SetupPage_AnswerOutOfTheControlsRange_SaysNotInValidArea()
         Ui.Run(Sub()
-                   Dim f = Ui.Main()
-                   f.boPasswordService = True
-                   Try
-                       f = Ui.Connect("OLM")
-                       Library.SendCommand_1(Chr(27) & "w923;70000" & Chr(13))
-                       f.menuSetup.PerformClick()
-                       Assert.Equal("+++ one or more parameter not in valid area +++", f.labMessage.Text)
-                       Library.SendCommand_1(Chr(27) & "w923;10" & Chr(13))
-                   Finally
-                       f.boPasswordService = False
-                   End Try
+                   Dim f = Ui.Connect("OLM", service:=True)
+                   Library.SendCommand_1(Chr(27) & "w923;70000" & Chr(13))
+                   f.menuSetup.PerformClick()
+                   Assert.Equal("+++ one or more parameter not in valid area +++", f.labMessage.Text)
+                   Library.SendCommand_1(Chr(27) & "w923;10" & Chr(13))
                End Sub)
     End Sub
 
     <Fact>
     Public Sub SetupPage_HeldStepperTestRunsTheStepperUntilReleased()
         Ui.Run(Sub()
-                   Dim f = Ui.Main()
-                   f.boPasswordService = True
-                   Try
-                       f = Ui.Connect("L201")
-                       f.menuSetup.PerformClick()
-                       Ui.Press(f.cmdSupTestStepperFP)
-                       f.cmdDisplayRefresh.PerformClick()
-                       Assert.Equal("TEST w944", f.labDisplayLine1.Text)
-                       Ui.Release(f.cmdSupTestStepperFP)
-                       f.cmdDisplayRefresh.PerformClick()
-                       Assert.Equal("READY", f.labDisplayLine1.Text)
-                   Finally
-                       f.boPasswordService = False
-                   End Try
+                   Dim f = Ui.Connect("L201", service:=True)
+                   f.menuSetup.PerformClick()
+                   Ui.Press(f.cmdSupTestStepperFP)
+                   f.cmdDisplayRefresh.PerformClick()
+                   Assert.Equal("TEST w944", f.labDisplayLine1.Text)
+                   Ui.Release(f.cmdSupTestStepperFP)
+                   f.cmdDisplayRefresh.PerformClick()
+                   Assert.Equal("READY", f.labDisplayLine1.Text)
                End Sub)
     End Sub
 

@@ -79,9 +79,10 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Opens the Connection page and connects to the stand-in of the model, as a user does.
+    ''' Opens the Connection page and connects to the stand-in of the model, as a user does, with
+    ''' the service or administrator rights given (they count when connecting).
     ''' </summary>
-    Public Function Connect(model As String) As Form1
+    Public Function Connect(model As String, Optional service As Boolean = False, Optional admin As Boolean = False) As Form1
         Dim f = Main()
         f.menuConnection.PerformClick()
         If f.cmdDisconnect.Enabled Then
@@ -90,7 +91,11 @@ Module Ui
             End Using
         End If
         f.cmbCOM.Text = Port(model)
+        f.boPasswordService = service
+        f.boPasswordAdmin = admin
         f.cmdConnect.PerformClick()
+        f.boPasswordService = False
+        f.boPasswordAdmin = False
         Return f
     End Function
 

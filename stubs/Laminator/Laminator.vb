@@ -26,8 +26,16 @@ Module Laminator
     Private Eeprom As Dictionary(Of String, String)
     Private Const SAVE As String = "w950"
     Private Const RESET As String = "w940"
+    ' EEPROM operations of the System page, each the values it sets in both copies.
+    Private ReadOnly EepromActions As New Dictionary(Of String, String) From {
+        {"w970", "w951=+ w952=+ w953=-"},
+        {"w971", "w951=-"},
+        {"w972", "w952=-"},
+        {"w973", "w951=- w952=- w953=+ y8a= y8b="},
+        {"w974", "w961=0 w962=0 w963=0 w964=0"},
+        {"w975", "w965=0 w966=0 w967=0 w968=0"}}
     ' Motors that run while a button is held.
-    Private ReadOnly Held As New List(Of String) From {"w941", "w942", "w943", "w944", "w945"}
+    Private ReadOnly Held As New List(Of String) From {"w941", "w942", "w943", "w944", "w945", "w946", "w947"}
     Private ReadOnly Running As New HashSet(Of String)
 
     ' The card run: Idle, GotIt, Lami, InPos (held at the front until E), Eject.
@@ -67,15 +75,19 @@ Module Laminator
             "w912=0 K80=0 K02=0 K20=1 K01=1 K04=0 w913=0 w914=0 K40=0 w915=600 K10=0 w916=0 w917=0 w918=1 " &
             "w921=841 w922=290 w923=10 w924=750 w925=0 w926=2500 w927=2000 w928=2500 " &
             "w931=1300 w932=2200 w933=1300 w934=2200 " &
-            "w951=+ w952=+ w953=- w956=01 w957=" & DefaultTag & " w958=1 w959=1 " &
+            "w951=+ w952=+ w953=- w956=01 w957=" & DefaultTag & " w958=1 w959=1 w948=0 " &
             "w961=17 w962=1234 w963=3 w964=250 w965=2 w966=1 w967=0 w968=5"
-        For Each pair In defaults.Split(" "c)
-            Values(pair.Split("="c)(0)) = pair.Split("="c)(1)
-        Next
+        Assign(Values, defaults)
         Values("y8a") = "PCB-" & Model & "-0815"
         Values("y8b") = Model & "-004711"
         If Model = "L201" Then Values("w99C") = "30" : Values("w912") = "2"
         If L006Family Then Values("w921") = "116"
+    End Sub
+
+    Private Sub Assign(copy As Dictionary(Of String, String), assignments As String)
+        For Each pair In assignments.Split(" "c)
+            copy(pair.Split("="c)(0)) = pair.Split("="c)(1)
+        Next
     End Sub
 
     Private Function Version() As String
@@ -140,6 +152,11 @@ Module Laminator
         Dim value = If(parts.Length > 1, parts(1), Nothing)
         If Held.Contains(code) And value IsNot Nothing Then
             If value = "1" Then Running.Add(code) Else Running.Remove(code)
+            Return ""
+        End If
+        If EepromActions.ContainsKey(code) Then
+            Assign(Values, EepromActions(code))
+            Assign(Eeprom, EepromActions(code))
             Return ""
         End If
         Select Case code

@@ -3,7 +3,50 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits Form
 
-    Private Sub menuExample_Click(sender As Object, e As EventArgs)
+    Private Sub ControlToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ControlToolStripMenuItem.Click
+        menuControl.PerformClick()
+    End Sub
+
+    Private Sub ExampleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExampleToolStripMenuItem.Click
+        menuExample.PerformClick()
+    End Sub
+
+    Private Sub menuControl_Click(sender As Object, e As EventArgs) Handles menuControl.Click
+        If sMenuPosition = "Control" And boTasteRefresh = False Then Exit Sub
+        SelectMenu("Control")
+        labMessage.Text = ""
+        Call Display()
+        boTasteRefresh = False
+        Call RefreshControl()
+    End Sub
+
+    Private Sub RefreshControl()
+        Call RefreshStatus()
+        Call RefreshAlifeStatus()
+        Call RefreshRibbonStatus()
+        Call RefreshFoilStatus()
+    End Sub
+
+    ''' <summary>
+    ''' Each button of the Commands group and each lamination button sends the command its label
+    ''' names, shows it in the monitor and refreshes the statuses.
+    ''' </summary>
+    Private Sub cmdControl_Click(sender As Object, e As EventArgs) Handles cmdE.Click, cmdClear.Click, cmdRB.Click, cmdRN.Click, cmdRS.Click, cmdRC.Click, cmdFrontLamination.Click, cmdBackLamination.Click, cmdNormalLamination.Click
+        Dim sCommand As String = "E"
+        If sender Is cmdClear Then sCommand = "!c"
+        If sender Is cmdRB Then sCommand = "RB"
+        If sender Is cmdRN Then sCommand = "RN"
+        If sender Is cmdRS Then sCommand = "RS"
+        If sender Is cmdRC Then sCommand = "RC"
+        If sender Is cmdFrontLamination Then sCommand = "K02;3"
+        If sender Is cmdBackLamination Then sCommand = "K02;4"
+        If sender Is cmdNormalLamination Then sCommand = "K02;0"
+        SendCommand_1(Chr(27) + sCommand + vbCr)
+        Call Monitor("<esc>" + sCommand + "<cr>")
+        Call RefreshControl()
+    End Sub
+
+    Private Sub menuExample_Click(sender As Object, e As EventArgs) Handles menuExample.Click
         ' When the Example panel is already showing, a menu click does nothing unless
         ' boTasteRefresh was set to force a reset. The flag is cleared again after the reset.
         If sMenuPosition = "Example" And boTasteRefresh = False Then Exit Sub
@@ -65,7 +108,7 @@ Partial Public Class Form1
         noEvent = False
     End Sub
 
-    Private Sub cmdClearMonitor_Click(sender As Object, e As EventArgs)
+    Private Sub cmdClearMonitor_Click(sender As Object, e As EventArgs) Handles cmdClearMonitor.Click
         txtMonitor.Text = ""
     End Sub
 
@@ -75,7 +118,7 @@ Partial Public Class Form1
     ''' commands. boTasteRefresh is set so that menuExample_Click resets the panel even though
     ''' Example is already the selected menu.
     ''' </summary>
-    Private Sub cmdCancelExample_Click(sender As Object, e As EventArgs)
+    Private Sub cmdCancelExample_Click(sender As Object, e As EventArgs) Handles cmdCancelExample.Click
         Call Monitor("cancel example")
         boCancelExample = True
         Application.DoEvents()
@@ -87,7 +130,7 @@ Partial Public Class Form1
 
     '*** EXAMPLE 1 ***
 
-    Private Sub cmdE1_1_Click(sender As Object, e As EventArgs)
+    Private Sub cmdE1_1_Click(sender As Object, e As EventArgs) Handles cmdE1_1.Click
         Call Monitor("")
         Call Monitor("start example 1")
         boCancelExample = False
@@ -269,7 +312,7 @@ Partial Public Class Form1
 
     '*** EXAMPLE 2 ***
 
-    Private Sub cmdE2_1_Click(sender As Object, e As EventArgs)
+    Private Sub cmdE2_1_Click(sender As Object, e As EventArgs) Handles cmdE2_1.Click
         Call Monitor("")
         Call Monitor("start example 2")
         boCancelExample = False
@@ -290,7 +333,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub cmdE2_2a_Click(sender As Object, e As EventArgs)
+    Private Sub cmdE2_2a_Click(sender As Object, e As EventArgs) Handles cmdE2_2a.Click
         SendCommand_1(Chr(27) + "K80;0" + vbCr)
         Call Monitor("<esc>K80;0<cr>")
         cmdE2_2a.ForeColor = Color.Green
@@ -300,7 +343,7 @@ Partial Public Class Form1
         cmdE2_3.Focus()
     End Sub
 
-    Private Sub cmdE2_2b_Click(sender As Object, e As EventArgs)
+    Private Sub cmdE2_2b_Click(sender As Object, e As EventArgs) Handles cmdE2_2b.Click
         SendCommand_1(Chr(27) + "K80;1" + vbCr)
         Call Monitor("<esc>K80;1<cr>")
         cmdE2_2a.ForeColor = Color.Blue
@@ -310,7 +353,7 @@ Partial Public Class Form1
         cmdE2_3.Focus()
     End Sub
 
-    Private Sub cmdE2_3_Click(sender As Object, e As EventArgs)
+    Private Sub cmdE2_3_Click(sender As Object, e As EventArgs) Handles cmdE2_3.Click
         cmdE2_2a.Enabled = False
         cmdE2_2b.Enabled = False
         ' Hides the mode button that is not in effect, so the choice stays fixed once lamination

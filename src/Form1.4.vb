@@ -638,50 +638,16 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub numHeatingCycle_ValueChanged(sender As Object, e As EventArgs) Handles numHeatingCycle.ValueChanged
+    ''' <summary>
+    ''' Same write and read-back sequence as numTofPosition_ValueChanged; the controls are read
+    ''' and written with w924 to w928 in this order.
+    ''' </summary>
+    Private Sub numSetupValue_ValueChanged(sender As Object, e As EventArgs) Handles numHeatingCycle.ValueChanged, numHeatingOffset.ValueChanged, numUrefStepperFP.ValueChanged, numUrefStepperHP.ValueChanged, numUrefAufwickler.ValueChanged
         If Not noEvent Then
-            If Library.SendCommand(ESC + "w924;" & numHeatingCycle.Value & CR, numHeatingCycle) = "" Then
-                numHeatingCycle.Value = Library.SendCommand(ESC + "w924" + CR, numHeatingCycle)
-                Speichern()
-            End If
-            cmdExit.Focus()
-        End If
-    End Sub
-
-    Private Sub numHeatingOffset_ValueChanged(sender As Object, e As EventArgs) Handles numHeatingOffset.ValueChanged
-        If Not noEvent Then
-            If Library.SendCommand(ESC + "w925;" & numHeatingOffset.Value & CR, numHeatingOffset) = "" Then
-                numHeatingOffset.Value = Library.SendCommand(ESC + "w925" + CR, numHeatingOffset)
-                Speichern()
-            End If
-            cmdExit.Focus()
-        End If
-    End Sub
-
-    Private Sub numUrefStepperFP_ValueChanged(sender As Object, e As EventArgs) Handles numUrefStepperFP.ValueChanged
-        If Not noEvent Then
-            If Library.SendCommand(ESC + "w926;" & numUrefStepperFP.Value & CR, numUrefStepperFP) = "" Then
-                numUrefStepperFP.Value = Library.SendCommand(ESC + "w926" + CR, numUrefStepperFP)
-                Speichern()
-            End If
-            cmdExit.Focus()
-        End If
-    End Sub
-
-    Private Sub numUrefStepperHP_ValueChanged(sender As Object, e As EventArgs) Handles numUrefStepperHP.ValueChanged
-        If Not noEvent Then
-            If Library.SendCommand(ESC + "w927;" & numUrefStepperHP.Value & CR, numUrefStepperHP) = "" Then
-                numUrefStepperHP.Value = Library.SendCommand(ESC + "w927" + CR, numUrefStepperHP)
-                Speichern()
-            End If
-            cmdExit.Focus()
-        End If
-    End Sub
-
-    Private Sub numUrefAufwickler_ValueChanged(sender As Object, e As EventArgs) Handles numUrefAufwickler.ValueChanged
-        If Not noEvent Then
-            If Library.SendCommand(ESC + "w928;" & numUrefAufwickler.Value & CR, numUrefAufwickler) = "" Then
-                numUrefAufwickler.Value = Library.SendCommand(ESC + "w928" + CR, numUrefAufwickler)
+            Dim num As NumericUpDown = sender
+            Dim sCode As String = "w92" & CStr(4 + Array.IndexOf({numHeatingCycle, numHeatingOffset, numUrefStepperFP, numUrefStepperHP, numUrefAufwickler}, num))
+            If Library.SendCommand(ESC + sCode + ";" & num.Value & CR, num) = "" Then
+                num.Value = Library.SendCommand(ESC + sCode + CR, num)
                 Speichern()
             End If
             cmdExit.Focus()
@@ -820,32 +786,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' A new transmitter value is sent, then the light barrier is read again.
+    ''' A new transmitter value is sent (w931 to w934 for LS1, LS2, LS3, INDEX), then the light
+    ''' barrier is read again through its Go button.
     ''' </summary>
-    Private Sub numUrefTSensorLS1_ValueChanged(sender As Object, e As EventArgs) Handles numUrefTSensorLS1.ValueChanged
-        If Not noEvent AndAlso Library.SendCommand(ESC + "w931;" & numUrefTSensorLS1.Value & CR, numUrefTSensorLS1) = "" Then
-            cmdGoSensorLS1.PerformClick()
-            Speichern()
-        End If
-    End Sub
-
-    Private Sub numUrefTSensorLS2_ValueChanged(sender As Object, e As EventArgs) Handles numUrefTSensorLS2.ValueChanged
-        If Not noEvent AndAlso Library.SendCommand(ESC + "w932;" & numUrefTSensorLS2.Value & CR, numUrefTSensorLS2) = "" Then
-            cmdGoSensorLS2.PerformClick()
-            Speichern()
-        End If
-    End Sub
-
-    Private Sub numUrefTSensorLS3_ValueChanged(sender As Object, e As EventArgs) Handles numUrefTSensorLS3.ValueChanged
-        If Not noEvent AndAlso Library.SendCommand(ESC + "w933;" & numUrefTSensorLS3.Value & CR, numUrefTSensorLS3) = "" Then
-            cmdGoSensorLS3.PerformClick()
-            Speichern()
-        End If
-    End Sub
-
-    Private Sub numUrefTSensorINDEX_ValueChanged(sender As Object, e As EventArgs) Handles numUrefTSensorINDEX.ValueChanged
-        If Not noEvent AndAlso Library.SendCommand(ESC + "w934;" & numUrefTSensorINDEX.Value & CR, numUrefTSensorINDEX) = "" Then
-            cmdGoSensorINDEX.PerformClick()
+    Private Sub numUrefTSensor_ValueChanged(sender As Object, e As EventArgs) Handles numUrefTSensorLS1.ValueChanged, numUrefTSensorLS2.ValueChanged, numUrefTSensorLS3.ValueChanged, numUrefTSensorINDEX.ValueChanged
+        Dim i As Integer = Array.IndexOf({numUrefTSensorLS1, numUrefTSensorLS2, numUrefTSensorLS3, numUrefTSensorINDEX}, sender)
+        If Not noEvent AndAlso Library.SendCommand(ESC + "w93" & CStr(i + 1) & ";" & sender.Value & CR, sender) = "" Then
+            Call {cmdGoSensorLS1, cmdGoSensorLS2, cmdGoSensorLS3, cmdGoSensorINDEX}(i).PerformClick()
             Speichern()
         End If
     End Sub

@@ -583,6 +583,8 @@ Partial Public Class Form1
         cmdDisplayDC.Enabled = False
         cmdDisplayF1.Enabled = False
         cmdDisplayClear.Enabled = False
+        cmdDisplayRefreshLive.Enabled = False
+        bDisplaySelLive = 0
     End Sub
 
     Private Sub cmbCOM_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCOM.SelectedIndexChanged

@@ -138,4 +138,18 @@ Public Class ConnectionTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub DisplayPanel_DisconnectDuringTheLiveRefreshEndsItAndDisablesTheButton()
+        Ui.Run(Sub()
+                   Dim f = Ui.Connect("L201", admin:=True)
+                   Ui.Later(500, Sub() f.cmdDisconnect.PerformClick())
+                   f.cmdDisplayRefreshLive.PerformClick()
+                   Assert.False(f.SerialPort1.IsOpen)
+                   Assert.False(f.cmdDisplayRefreshLive.Enabled)
+                   Assert.Equal(Color.Black, f.labDisplayStatus.ForeColor)
+                   f.cmdDisplayRefreshLive.PerformClick()
+                   Assert.Equal(Color.LightGray, f.cmdDisplayRefreshLive.BackColor)
+               End Sub)
+    End Sub
+
 End Class

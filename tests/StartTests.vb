@@ -15,6 +15,7 @@ Public Class StartTests
                    Assert.True(f.cmdConnect.Enabled)
                    Assert.False(f.cmdDisconnect.Enabled)
                    Assert.False(f.cmdSave.Enabled)
+                   Assert.False(f.cmdDisplayRefreshLive.Enabled)
                    For Each item In {f.menuSetting, f.menuDevice, f.menuSetup, f.menuSensors, f.menuTest, f.menuSystem, f.menuControl, f.menuExample, f.FirmwareUpdateToolStripMenuItem, f.ParameterUploadToolStripMenuItem}
                        Assert.False(item.Enabled)
                    Next

@@ -425,13 +425,14 @@ Partial Public Class Form1
         Try
             ' The remote file's leading characters are compared as text; any mismatch counts as a
             ' newer version.
-            My.Computer.Network.Ping("www.vendor.example")
+            If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
             Dim request_1 As String = "ftp://vendor.example/winControl/LamiControl/VersionNew.txt"
             Dim requestFTP_1 As System.Net.WebClient = New System.Net.WebClient()
             requestFTP_1.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
             Dim newVersionBez, newVersion As String
             Dim reader_1 As New IO.StreamReader(requestFTP_1.OpenRead(request_1))
             newVersion = reader_1.ReadToEnd
+            reader_1.Close()
             ' Only the first 17 characters of the remote file are compared with
             ' Form6_LC.sActFilename, so a trailing line break in the file does not count as a
             ' difference.
@@ -446,13 +447,14 @@ Partial Public Class Form1
 
         If _LXS_VERSION = True Then
             Try
-                My.Computer.Network.Ping("www.vendor.example")
+                If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
                 Dim request As String = "ftp://vendor.example/winControl/LamiControl/LXS/VersionNew.txt"
                 Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
                 requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
                 Dim newVersionBez, newVersion As String
                 Dim reader As New IO.StreamReader(requestFTP.OpenRead(request))
                 newVersion = reader.ReadToEnd
+                reader.Close()
                 ' LXS compares the first 13 characters with the !v reply; the other families
                 ' compare 14. Each length must match that family's reply format, or every check
                 ' reports a new version.
@@ -470,13 +472,14 @@ Partial Public Class Form1
 
         If _L006_VERSION = True Then
             Try
-                My.Computer.Network.Ping("www.vendor.example")
+                If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
                 Dim request As String = "ftp://vendor.example/winControl/LamiControl/L006/VersionNew.txt"
                 Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
                 requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
                 Dim newVersionBez, newVersion As String
                 Dim reader As New IO.StreamReader(requestFTP.OpenRead(request))
                 newVersion = reader.ReadToEnd
+                reader.Close()
                 newVersionBez = Mid(newVersion, 1, 14)
                 If newVersionBez <> txtConInfo.Text Then
                     labVersionsCheckFW.ForeColor = Color.Red
@@ -493,13 +496,14 @@ Partial Public Class Form1
         ' compared against the L201 version file.
         If _L201_VERSION = True And _CL50_VERSION = False Then
             Try
-                My.Computer.Network.Ping("www.vendor.example")
+                If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
                 Dim request As String = "ftp://vendor.example/winControl/LamiControl/L201/VersionNew.txt"
                 Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
                 requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
                 Dim newVersionBez, newVersion As String
                 Dim reader As New IO.StreamReader(requestFTP.OpenRead(request))
                 newVersion = reader.ReadToEnd
+                reader.Close()
                 newVersionBez = Mid(newVersion, 1, 14)
                 If newVersionBez <> txtConInfo.Text Then
                     labVersionsCheckFW.ForeColor = Color.Red
@@ -514,13 +518,14 @@ Partial Public Class Form1
 
         If _L201_VERSION = True And _CL50_VERSION = True Then
             Try
-                My.Computer.Network.Ping("www.vendor.example")
+                If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
                 Dim request As String = "ftp://vendor.example/winControl/LamiControl/CL50/VersionNew.txt"
                 Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
                 requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
                 Dim newVersionBez, newVersion As String
                 Dim reader As New IO.StreamReader(requestFTP.OpenRead(request))
                 newVersion = reader.ReadToEnd
+                reader.Close()
                 newVersionBez = Mid(newVersion, 1, 14)
                 If newVersionBez <> txtConInfo.Text Then
                     labVersionsCheckFW.ForeColor = Color.Red
@@ -670,10 +675,11 @@ Partial Public Class Form1
     Private Sub numTemperature_ValueChanged(sender As Object, e As EventArgs) Handles numTemperature.ValueChanged
         If noEvent = True Then Exit Sub
         ' An empty reply counts as accepted. The value is then read back so the control shows what
-        ' the device stored. If that differs, assigning it raises ValueChanged again and sends it
-        ' once more; an equal value raises no event.
+        ' the device stored; without an answer it keeps the value sent. If that differs, assigning
+        ' it raises ValueChanged again and sends it once more; an equal value raises no event.
         If SendCommand(sESC & "w99T" & sSEMIC & CStr(numTemperature.Value) & sCR, numTemperature) = "" Then
-            numTemperature.Value = CDec(SendCommand(sESC & "w99T" & sCR, numTemperature))
+            sTemperature = SendCommand(sESC & "w99T" & sCR, numTemperature)
+            If sTemperature <> "?" Then numTemperature.Value = CDec(sTemperature)
             Call Monitor("<esc>T" & CStr(numTemperature.Value) & "<cr>")
             ' The target temperature shown on the display panel changes with this setting, so the
             ' panel is redrawn.
@@ -692,7 +698,8 @@ Partial Public Class Form1
         ' Same accept-and-read-back pattern as numTemperature_ValueChanged, without redrawing the
         ' display.
         If SendCommand(sESC & "w99G" & sSEMIC & CStr(numLaminationSpeed.Value) & sCR, numLaminationSpeed) = "" Then
-            numLaminationSpeed.Value = CDec(SendCommand(sESC & "w99G" & sCR, numLaminationSpeed))
+            sLaminationSpeed = SendCommand(sESC & "w99G" & sCR, numLaminationSpeed)
+            If sLaminationSpeed <> "?" Then numLaminationSpeed.Value = CDec(sLaminationSpeed)
             Call Monitor("<esc>G" & CStr(numLaminationSpeed.Value) & "<cr>")
             cmdSave.ForeColor = Color.Blue
             cmdSave.Enabled = True

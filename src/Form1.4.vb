@@ -275,9 +275,9 @@ Partial Public Class Form1
         If sDoubleSided = "1" Then chkDoubleSided.Checked = True
         If sFeeder = "1" Then chkStaFeeder.Checked = True
         sSensorStatus = Library.SendCommand_1(ESC + "w930" + CR)
-        ' Index 3 is the fourth character of the sensor reply, so the reply must be at least four
-        ' characters long. A "1" there checks the feeder even when the feeder setting reads "0".
-        If sSensorStatus(3) = "1" Then chkStaFeeder.Checked = True
+        ' The fourth character of the sensor reply is the feeder's bit (a shorter reply has none). A
+        ' "1" there checks the feeder even when the feeder setting reads "0".
+        If Mid(sSensorStatus, 4, 1) = "1" Then chkStaFeeder.Checked = True
         If sFlipper = "1" Then chkStaFlipper.Checked = True
         If sRFID = "1" Then chkStaRFID.Checked = True
 

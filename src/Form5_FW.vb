@@ -42,12 +42,14 @@ Public Class Form5_FW
                 reader = New System.IO.StreamReader(response, System.Text.Encoding.UTF7)
 
                 NewVersion = reader.ReadToEnd()
+                reader.Close()
                 txtVersion.Text = NewVersion.Replace(vbLf, Environment.NewLine)
 
                 response = ws.OpenRead(NewFile)
                 reader = New System.IO.StreamReader(response)
 
                 NewVersion = reader.ReadToEnd()
+                reader.Close()
                 LoadedVersion = Mid(NewVersion, 1, 13)
                 sNewFilename = Mid(NewVersion, 15, 12)
 
@@ -89,12 +91,14 @@ Public Class Form5_FW
                 reader = New System.IO.StreamReader(response, System.Text.Encoding.UTF7)
 
                 NewVersion = reader.ReadToEnd()
+                reader.Close()
                 txtVersion.Text = NewVersion.Replace(vbLf, Environment.NewLine)
 
                 response = ws.OpenRead(NewFile)
                 reader = New System.IO.StreamReader(response)
 
                 NewVersion = reader.ReadToEnd()
+                reader.Close()
                 LoadedVersion = Mid(NewVersion, 1, 14)
                 sNewFilename = Mid(NewVersion, 16, 13)
 
@@ -137,6 +141,7 @@ Public Class Form5_FW
                 reader = New System.IO.StreamReader(response, System.Text.Encoding.UTF7)
 
                 NewVersion = reader.ReadToEnd()
+                reader.Close()
                 txtVersion.Text = NewVersion.Replace(vbLf, Environment.NewLine)
                 txtVersion.Enabled = False
                 txtVersion.Enabled = True
@@ -145,6 +150,7 @@ Public Class Form5_FW
                 reader = New System.IO.StreamReader(response)
 
                 NewVersion = reader.ReadToEnd()
+                reader.Close()
                 LoadedVersion = Mid(NewVersion, 1, 14)
                 sNewFilename = Mid(NewVersion, 16, 13)
 
@@ -185,12 +191,14 @@ Public Class Form5_FW
                 reader = New System.IO.StreamReader(response, System.Text.Encoding.UTF7)
 
                 NewVersion = reader.ReadToEnd()
+                reader.Close()
                 txtVersion.Text = NewVersion.Replace(vbLf, Environment.NewLine)
 
                 response = ws.OpenRead(NewFile)
                 reader = New System.IO.StreamReader(response)
 
                 NewVersion = reader.ReadToEnd()
+                reader.Close()
                 LoadedVersion = Mid(NewVersion, 1, 14)
                 sNewFilename = Mid(NewVersion, 16, 13)
 
@@ -315,8 +323,10 @@ Public Class Form5_FW
                 Programmer(fullname & "\" & sNewFilename & ".hex")
             End If
 
-        Catch ex As Exception
+        Catch ex As Net.WebException
             MessageBox.Show("+++ No access to server +++", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 

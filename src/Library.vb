@@ -87,7 +87,7 @@ Module Library
 
         Try
             ' A failed ping throws into the Catch below, so nothing is downloaded or uploaded.
-            My.Computer.Network.Ping("www.device-service.example")
+            If Not My.Computer.Network.Ping("www.device-service.example") Then Throw New Net.NetworkInformation.PingException("www.device-service.example")
 
             ' Branch order picks the file. LXS is tested first. L201 with CL50 set goes to the
             ' CL50 log, L201 alone goes to the L201 log. If no flag matches, only an error message
@@ -190,7 +190,7 @@ Module Library
         ' If the server does not answer, the whole application restarts once the message is
         ' closed. On failure, the caller does not simply carry on.
         Try
-            My.Computer.Network.Ping("www.device-service.example")
+            If Not My.Computer.Network.Ping("www.device-service.example") Then Throw New Net.NetworkInformation.PingException("www.device-service.example")
         Catch ex As Exception
             MessageBox.Show("+++ No access to server +++", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Application.Restart()

@@ -24,6 +24,28 @@ Public Class PagesTests
     End Sub
 
     <Fact>
+    Public Sub SettingsPage_ReadBackWithoutAnAnswerKeepsTheValueSent()
+        Ui.Run(Sub()
+                   Dim f = Ui.Connect("CL50")
+                   f.menuSetting.PerformClick()
+                   Try
+                       Ui.Give("CL50", "mute", "1")
+                       f.numTemperature.Value = 160
+                       Assert.Equal(160D, f.numTemperature.Value)
+                       Assert.Equal(Color.Red, f.numTemperature.ForeColor)
+                       Ui.Give("CL50", "mute", "1")
+                       f.numLaminationSpeed.Value = 8
+                       Assert.Equal(8D, f.numLaminationSpeed.Value)
+                       Assert.True(f.cmdSave.Enabled)
+                   Finally
+                       Ui.Give("CL50", "mute", Nothing)
+                   End Try
+                   f.numTemperature.Value = 150
+                   f.numLaminationSpeed.Value = 6
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DevicePage_ReadsAndChangesTheRadiosAndBoxesAndSetsTheFactorySetting()
         Ui.Run(Sub()
                    Dim f = Ui.Connect("L201")
@@ -43,6 +65,25 @@ Public Class PagesTests
                    f.cmdRefresh.PerformClick()
                    Assert.True(f.radMenuFoilCategory_auto.Checked)
                    Assert.False(f.chkStandby.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DevicePage_SensorStatusWithoutAnAnswerStillLoadsThePageAndLetsItSend()
+        Ui.Run(Sub()
+                   Dim f = Ui.Connect("OLM")
+                   Ui.ForgetReceived("OLM")
+                   f.menuDevice.PerformClick()
+                   Try
+                       Ui.Give("OLM", "mute", CStr(Array.IndexOf(Ui.Received("OLM"), "<esc>w930<cr>")))
+                       f.cmdRefresh.PerformClick()
+                   Finally
+                       Ui.Give("OLM", "mute", Nothing)
+                   End Try
+                   Ui.ForgetReceived("OLM")
+                   f.chkHeatingOff.Checked = True
+                   f.chkHeatingOff.Checked = False
+                   Assert.Equal({"<esc>w913;1<cr>", "<esc>w913;0<cr>"}, Ui.Received("OLM"))
                End Sub)
     End Sub
 

@@ -68,10 +68,12 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Puts a file such as "card" or "jam" where the stand-in looks for it.
+    ''' Puts a file such as "card", "jam" or "mute" where the stand-in looks for it, with the text
+    ''' given; Nothing takes it away.
     ''' </summary>
-    Public Sub Give(model As String, name As String)
-        IO.File.WriteAllText(IO.Path.Combine(Folder(model), name), "")
+    Public Sub Give(model As String, name As String, Optional text As String = "")
+        Dim file = IO.Path.Combine(Folder(model), name)
+        If text Is Nothing Then IO.File.Delete(file) Else IO.File.WriteAllText(file, text)
     End Sub
 
     Private Function Folder(model As String) As String

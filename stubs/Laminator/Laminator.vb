@@ -6,8 +6,8 @@
 ''' ends in ESC on the L201 family. It keeps a working copy and an EEPROM copy of the settings,
 ''' answers from that state, and logs what it receives to received.log in its folder. A file named
 ''' "card" in that folder stands for the operator's card and starts a card run; a file named "jam"
-''' stops a running card with the error bit. A "$" outside a command enters the bootloader of
-''' Form5_FW.
+''' stops a running card with the error bit; a file named "mute" stands for a line that drops out. A
+''' "$" outside a command enters the bootloader of Form5_FW.
 ''' </summary>
 Module Laminator
     Private Const ESC As Char = ChrW(27)
@@ -117,7 +117,7 @@ Module Laminator
                 frame = Nothing
                 Log("<esc>" & command & "<cr>")
                 Dim answer = Respond(command)
-                If answer IsNot Nothing Then
+                If answer IsNot Nothing AndAlso Not Muted() Then
                     Send(stream, If(L201Family, command & ESC, "") & answer & CR)
                 End If
             ElseIf frame IsNot Nothing Then
@@ -131,6 +131,18 @@ Module Laminator
             End If
         Loop
     End Sub
+
+    ''' <summary>
+    ''' The "mute" file holds how many more answers get through (none when it is empty); after them
+    ''' nothing is answered until the file is gone.
+    ''' </summary>
+    Private Function Muted() As Boolean
+        Dim mute = Path.Combine(Folder, "mute")
+        If Not File.Exists(mute) Then Return False
+        Dim left = Val(File.ReadAllText(mute))
+        If left > 0 Then File.WriteAllText(mute, CStr(left - 1))
+        Return left <= 0
+    End Function
 
     Private Sub Send(stream As Stream, message As String)
         Dim bytes = Text.Encoding.ASCII.GetBytes(message)

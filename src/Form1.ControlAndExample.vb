@@ -41,7 +41,7 @@ Partial Public Class Form1
         If sender Is cmdFrontLamination Then sCommand = "K02;3"
         If sender Is cmdBackLamination Then sCommand = "K02;4"
         If sender Is cmdNormalLamination Then sCommand = "K02;0"
-        SendCommand_1(Chr(27) + sCommand + vbCr)
+        SendCommand_1(ESC + sCommand + vbCr)
         Call Monitor("<esc>" + sCommand + "<cr>")
         Call RefreshControl()
     End Sub
@@ -142,7 +142,7 @@ Partial Public Class Form1
         ' A K80 reply of 0 means normal foil mode, so the run uses a plain "next patch". Any other
         ' reply means alternative mode, so front-side and back-side patches are chosen separately.
         ' The mode buttons stay enabled so the operator can switch before continuing.
-        If SendCommand_1(Chr(27) + "K80" + vbCr) = 0 Then
+        If SendCommand_1(ESC + "K80" + vbCr) = 0 Then
             cmdE1_2a.ForeColor = Color.Green
             cmdE1_3.Text = "next patch"
             cmdE1_8.Text = "next patch"
@@ -160,7 +160,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdE1_2a_Click(sender As Object, e As EventArgs) Handles cmdE1_2a.Click
-        SendCommand_1(Chr(27) + "K80;0" + vbCr)
+        SendCommand_1(ESC + "K80;0" + vbCr)
         Call Monitor("<esc>K80;0<cr>")
         cmdE1_2a.ForeColor = Color.Green
         cmdE1_2b.ForeColor = Color.Blue
@@ -172,7 +172,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdE1_2b_Click(sender As Object, e As EventArgs) Handles cmdE1_2b.Click
-        SendCommand_1(Chr(27) + "K80;1" + vbCr)
+        SendCommand_1(ESC + "K80;1" + vbCr)
         Call Monitor("<esc>K80;1<cr>")
         cmdE1_2a.ForeColor = Color.Blue
         cmdE1_2b.ForeColor = Color.Green
@@ -186,7 +186,7 @@ Partial Public Class Form1
     Private Sub cmdE1_3_Click(sender As Object, e As EventArgs) Handles cmdE1_3.Click
         ' This step is reachable only in alternative mode, where the front-side patch is selected
         ' before the card is fed.
-        SendCommand_1(Chr(27) + "K02;3" + vbCr)
+        SendCommand_1(ESC + "K02;3" + vbCr)
         Call Monitor("<esc>K02;3<cr>")
         cmdE1_2a.Enabled = False
         cmdE1_2b.Enabled = False
@@ -201,12 +201,12 @@ Partial Public Class Form1
         cmdE1_2b.Enabled = False
         ' The mode is read again here because either mode button may have been pressed since
         ' start. The button for the mode not in effect is hidden for the rest of the run.
-        If SendCommand_1(Chr(27) + "K80" + vbCr) = 0 Then
+        If SendCommand_1(ESC + "K80" + vbCr) = 0 Then
             cmdE1_2b.Visible = False
         Else
             cmdE1_2a.Visible = False
         End If
-        SendCommand_1(Chr(27) + "K04;1" + vbCr)
+        SendCommand_1(ESC + "K04;1" + vbCr)
         Call Monitor("<esc>K04;1<cr>")
         cmdE1_4.Enabled = False
         txtE1_5.Enabled = True
@@ -248,12 +248,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdE1_7_Click(sender As Object, e As EventArgs) Handles cmdE1_7.Click
-        SendCommand_1(Chr(27) + "E" + vbCr)
+        SendCommand_1(ESC + "E" + vbCr)
         Call Monitor("<esc>E<cr>")
         cmdE1_7.Enabled = False
         ' In normal mode the run goes straight to the final step. In alternative mode the
         ' back-side patch must be selected first.
-        If SendCommand_1(Chr(27) + "K80" + vbCr) = 0 Then
+        If SendCommand_1(ESC + "K80" + vbCr) = 0 Then
             cmdE1_9.Enabled = True
             cmdE1_9.Focus()
         Else
@@ -263,7 +263,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdE1_8_Click(sender As Object, e As EventArgs) Handles cmdE1_8.Click
-        SendCommand_1(Chr(27) + "K02;4" + vbCr)
+        SendCommand_1(ESC + "K02;4" + vbCr)
         Call Monitor("<esc>K02;4<cr>")
         cmdE1_8.Enabled = False
         cmdE1_9.Enabled = True
@@ -271,7 +271,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdE1_9_Click(sender As Object, e As EventArgs) Handles cmdE1_9.Click
-        SendCommand_1(Chr(27) + "K04;0" + vbCr)
+        SendCommand_1(ESC + "K04;0" + vbCr)
         Call Monitor("<esc>K04;0<cr>")
         cmdE1_9.Enabled = False
         txtE1_10.Enabled = True
@@ -324,7 +324,7 @@ Partial Public Class Form1
         ' caption.
         cmdE2_3.Enabled = True
         cmdE2_3.Focus()
-        If SendCommand_1(Chr(27) + "K80" + vbCr) = 0 Then
+        If SendCommand_1(ESC + "K80" + vbCr) = 0 Then
             cmdE2_2a.ForeColor = Color.Green
             cmdE2_3.Text = "  both-sides lamination   starting with: next patch"
         Else
@@ -334,7 +334,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdE2_2a_Click(sender As Object, e As EventArgs) Handles cmdE2_2a.Click
-        SendCommand_1(Chr(27) + "K80;0" + vbCr)
+        SendCommand_1(ESC + "K80;0" + vbCr)
         Call Monitor("<esc>K80;0<cr>")
         cmdE2_2a.ForeColor = Color.Green
         cmdE2_2b.ForeColor = Color.Blue
@@ -344,7 +344,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdE2_2b_Click(sender As Object, e As EventArgs) Handles cmdE2_2b.Click
-        SendCommand_1(Chr(27) + "K80;1" + vbCr)
+        SendCommand_1(ESC + "K80;1" + vbCr)
         Call Monitor("<esc>K80;1<cr>")
         cmdE2_2a.ForeColor = Color.Blue
         cmdE2_2b.ForeColor = Color.Green
@@ -358,12 +358,12 @@ Partial Public Class Form1
         cmdE2_2b.Enabled = False
         ' Hides the mode button that is not in effect, so the choice stays fixed once lamination
         ' starts.
-        If SendCommand_1(Chr(27) + "K80" + vbCr) = 0 Then
+        If SendCommand_1(ESC + "K80" + vbCr) = 0 Then
             cmdE2_2b.Visible = False
         Else
             cmdE2_2a.Visible = False
         End If
-        SendCommand_1(Chr(27) + "RB" + vbCr)
+        SendCommand_1(ESC + "RB" + vbCr)
         Call Monitor("<esc>RB<cr>")
         cmdE2_3.Enabled = False
         txtE2_4.Enabled = True
@@ -477,7 +477,7 @@ Partial Public Class Form1
     ''' running wait loop keeps seeing the old state.
     ''' </summary>
     Public Sub RefreshStatus()
-        labDisplayStatus.Text = SendCommand_1(Chr(27) + "!f" + vbCr)
+        labDisplayStatus.Text = SendCommand_1(ESC + "!f" + vbCr)
         If labDisplayStatus.Text(0) = "?" Then
             labMessage.ForeColor = Color.Red
             labMessage.Text = "+++ status: response is missing +++"
@@ -628,7 +628,7 @@ Partial Public Class Form1
     Public Sub RefreshAlifeStatus()
         ' Only the first character of the reply is used. Any value other than 0, 1, 2 or 4 leaves
         ' all four radios unchecked.
-        sMessage = SendCommand_1(Chr(27) + "!r" + vbCr)
+        sMessage = SendCommand_1(ESC + "!r" + vbCr)
         If sMessage(0) = "?" Then
             labMessage.ForeColor = Color.Red
             labMessage.Text = "+++ alife status: response is missing +++"
@@ -654,7 +654,7 @@ Partial Public Class Form1
     Public Sub RefreshRibbonStatus()
         ' Only the first character is used. Any value other than 0 to 3 leaves all four radios
         ' unchecked.
-        sMessage = SendCommand_1(Chr(27) + "!R" + vbCr)
+        sMessage = SendCommand_1(ESC + "!R" + vbCr)
         If sMessage(0) = "?" Then
             labMessage.ForeColor = Color.Red
             labMessage.Text = "+++ ribbon status: response is missing +++"
@@ -680,7 +680,7 @@ Partial Public Class Form1
     Public Sub RefreshFoilStatus()
         ' The three queries run in order and each stops the method when its reply starts with "?".
         ' Radio groups that come after a failed query keep their previous state.
-        sMessage = SendCommand_1(Chr(27) + "K80" + vbCr)
+        sMessage = SendCommand_1(ESC + "K80" + vbCr)
         If sMessage(0) = "?" Then
             labMessage.ForeColor = Color.Red
             labMessage.Text = "+++ <esc>w9xx: response is missing +++"
@@ -694,7 +694,7 @@ Partial Public Class Form1
             Case "1"c
                 rad_FSTA_Alternative.Checked = True
         End Select
-        sMessage = SendCommand_1(Chr(27) + "w91a" + vbCr)
+        sMessage = SendCommand_1(ESC + "w91a" + vbCr)
         If sMessage(0) = "?" Then
             labMessage.ForeColor = Color.Red
             labMessage.Text = "+++ <esc>w9xx: response is missing +++"
@@ -708,7 +708,7 @@ Partial Public Class Form1
             Case "1"c
                 rad_FSTA__Alternative.Checked = True
         End Select
-        sMessage = SendCommand_1(Chr(27) + "w91b" + vbCr)
+        sMessage = SendCommand_1(ESC + "w91b" + vbCr)
         If sMessage(0) = "?" Then
             labMessage.ForeColor = Color.Red
             labMessage.Text = "+++ <esc>w9xx: response is missing +++"

@@ -22,7 +22,7 @@ Public Class Form5_FW
 
 
         ' Read Version of target device
-        Form1.txtConInfo.Text = Library.SendCommand(Chr(&H1B) & "!v" & vbCr, Form1.txtConInfo)
+        Form1.txtConInfo.Text = Library.SendCommand(ESC & "!v" & vbCr, Form1.txtConInfo)
 
         If Form1._LXS_VERSION Then
             'the server's path to the file

@@ -33,10 +33,10 @@ Module Library
             ' L201 replies start with a part that ends in ESC. That part is read and thrown away,
             ' so only the text after ESC is returned.
             If Form1._L201_VERSION Then
-                Form1.SerialPort1.ReadTo(Chr(27))
+                Form1.SerialPort1.ReadTo(ESC)
             End If
             ' ReadTo consumes the carriage return but leaves it out of the result.
-            strReturn = Form1.SerialPort1.ReadTo(Chr(13))
+            strReturn = Form1.SerialPort1.ReadTo(CR)
             ' Keeps a gap of at least 5 ms before the next command is written.
             Threading.Thread.Sleep(5)
         Catch ex As Exception
@@ -60,9 +60,9 @@ Module Library
 
         Try
             If Form1._L201_VERSION Then
-                Form1.SerialPort1.ReadTo(Chr(27))
+                Form1.SerialPort1.ReadTo(ESC)
             End If
-            strRet = Form1.SerialPort1.ReadTo(Chr(13))
+            strRet = Form1.SerialPort1.ReadTo(CR)
             Threading.Thread.Sleep(5)
 
         Catch ex As Exception
@@ -83,7 +83,7 @@ Module Library
         Dim myFileContent As String
         Dim myNewFileContent As String
         ' Queried before the Try. If the device does not answer, "?" is logged as the nameplate.
-        Dim NameplateDevice As String = SendCommand_1("" + Chr(27) + "y8b" + Chr(13))
+        Dim NameplateDevice As String = SendCommand_1(ESC + "y8b" + CR)
 
         Try
             ' A failed ping throws into the Catch below, so nothing is downloaded or uploaded.
@@ -142,7 +142,7 @@ Module Library
         Dim myWebClient As New WebClient
         Dim myFileContent As String
         Dim myNewFileContent As String
-        Dim NameplateDevice As String = SendCommand_1("" + Chr(27) + "y8b" + Chr(13))
+        Dim NameplateDevice As String = SendCommand_1(ESC + "y8b" + CR)
 
         Try
             If Form1._LXS_VERSION Then

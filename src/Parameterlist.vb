@@ -42,8 +42,8 @@ Module Parameterlist
 
         ' The nameplate reply becomes the file name, both locally and on the server. Its
         ' characters go into the path unchanged.
-        sFilename = SendCommand_1("" + Chr(27) + "y8b" + Chr(13))
-        sFirmware = SendCommand_1("" + Chr(27) + "!v" + Chr(13))
+        sFilename = SendCommand_1(ESC + "y8b" + CR)
+        sFirmware = SendCommand_1(ESC + "!v" + CR)
 
         ' Chooses the first line of the file using the same flag order as the upload below.
         Dim ParaList1() As String = {"Unknown device protocol"}
@@ -129,26 +129,26 @@ Module Parameterlist
         WriteLine("Settings:")
         WriteLine("--------")
         Dim sResult As String
-        sResult = SendCommand_1("" + Chr(27) + "w99T" + Chr(13))
+        sResult = SendCommand_1(ESC + "w99T" + CR)
         WriteLine("Temperature: .............. " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w99G" + Chr(13))
+        sResult = SendCommand_1(ESC + "w99G" + CR)
         WriteLine("Lamination Speed: ......... " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w99D" + Chr(13))
+        sResult = SendCommand_1(ESC + "w99D" + CR)
         WriteLine("Delay Heatroller: ......... " + sResult)
         If Form1._L201_VERSION And Not Form1._CL50_VERSION Then
-            sResult = SendCommand_1("" + Chr(27) + "w99C" + Chr(13))
+            sResult = SendCommand_1(ESC + "w99C" + CR)
             WriteLine("Cool Down Time: ........... " + sResult)
         End If
-        sResult = SendCommand_1("" + Chr(27) + "w99H" + Chr(13))
+        sResult = SendCommand_1(ESC + "w99H" + CR)
         WriteLine("Transport Speed: .......... " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w99L" + Chr(13))
+        sResult = SendCommand_1(ESC + "w99L" + CR)
         WriteLine("Lamination Length: ........ " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w99N" + Chr(13))
+        sResult = SendCommand_1(ESC + "w99N" + CR)
         WriteLine("Foil Further Move: ........ " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w99P" + Chr(13))
+        sResult = SendCommand_1(ESC + "w99P" + CR)
         WriteLine("Foil Position: ............ " + sResult)
         If Not Form1._L006_VERSION Then
-            sResult = SendCommand_1("" + Chr(27) + "w911" + Chr(13))
+            sResult = SendCommand_1(ESC + "w911" + CR)
             WriteLine("Foil Position 2: .......... " + sResult)
         End If
     End Sub
@@ -158,7 +158,7 @@ Module Parameterlist
         WriteLine("Device:")
         WriteLine("------")
         Dim sResult, sResult2 As String
-        sResult = SendCommand_1("" + Chr(27) + "w912" + Chr(13))
+        sResult = SendCommand_1(ESC + "w912" + CR)
         ' Any other reply, including "?", writes no foil category line.
         If sResult = "0" Then
             WriteLine("Foil category: ............ manually - normal foil")
@@ -169,8 +169,8 @@ Module Parameterlist
         End If
         ' Patch is reported only when both replies are "1". Any other index reply, including "?",
         ' is reported as Thinfilm without index.
-        Dim sIndex As String = SendCommand_1("" + Chr(27) + "K20" + Chr(13))
-        Dim sPatch As String = SendCommand_1("" + Chr(27) + "K01" + Chr(13))
+        Dim sIndex As String = SendCommand_1(ESC + "K20" + CR)
+        Dim sPatch As String = SendCommand_1(ESC + "K01" + CR)
         If sIndex = "1" Then
             If sPatch = "1" Then
                 WriteLine("Foil type: ................ Patch")
@@ -178,14 +178,14 @@ Module Parameterlist
             End If
         Else : WriteLine("Foil type: ................ Thinfilm - Index = no")
         End If
-        sResult = SendCommand_1("" + Chr(27) + "K02" + Chr(13))
+        sResult = SendCommand_1(ESC + "K02" + CR)
         ' Only "0" counts as normal, so a failed read is reported as skip lamination.
         If sResult = "0" Then
             WriteLine("Operation mode: ........... normal")
         Else : WriteLine("Operation mode: ........... skip lamination")
         End If
-        sResult = SendCommand_1("" + Chr(27) + "K04" + Chr(13))
-        sResult2 = SendCommand_1("" + Chr(27) + "w914" + Chr(13))
+        sResult = SendCommand_1(ESC + "K04" + CR)
+        sResult2 = SendCommand_1(ESC + "w914" + CR)
         ' A K04 reply of "1" always means frontside. w914 is only checked for the backside case.
         If sResult = "1" Then
             WriteLine("Eject direction: .......... frontside")
@@ -195,18 +195,18 @@ Module Parameterlist
             Else : WriteLine("Eject direction: .......... backside")
             End If
         End If
-        sResult = SendCommand_1("" + Chr(27) + "w913" + Chr(13))
+        sResult = SendCommand_1(ESC + "w913" + CR)
         ' In the yes/no lines below, only "1" means yes, so a failed read prints no.
         If sResult = "1" Then
             WriteLine("Heating off: .............. yes")
         Else : WriteLine("Heating off: .............. no")
         End If
-        sResult = SendCommand_1("" + Chr(27) + "K40" + Chr(13))
+        sResult = SendCommand_1(ESC + "K40" + CR)
         If sResult = "1" Then
             WriteLine("Standby: .................. yes")
         Else : WriteLine("Standby: .................. no")
         End If
-        sResult = SendCommand_1("" + Chr(27) + "K10" + Chr(13))
+        sResult = SendCommand_1(ESC + "K10" + CR)
         If sResult = "1" Then
             WriteLine("double-sided: ............. yes")
         Else : WriteLine("double-sided: ............. no")
@@ -218,23 +218,23 @@ Module Parameterlist
         WriteLine("Setup:")
         WriteLine("-----")
         Dim sResult As String
-        sResult = SendCommand_1("" + Chr(27) + "w921" + Chr(13))
+        sResult = SendCommand_1(ESC + "w921" + CR)
         WriteLine("Card position: ............ " + sResult)
         If Not Form1._L006_VERSION Then
-            sResult = SendCommand_1("" + Chr(27) + "w922" + Chr(13))
+            sResult = SendCommand_1(ESC + "w922" + CR)
             WriteLine("Card position 2: .......... " + sResult)
         End If
-        sResult = SendCommand_1("" + Chr(27) + "w923" + Chr(13))
+        sResult = SendCommand_1(ESC + "w923" + CR)
         WriteLine("Lami length correction: ... " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w924" + Chr(13))
+        sResult = SendCommand_1(ESC + "w924" + CR)
         WriteLine("Heating cycle: ............ " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w925" + Chr(13))
+        sResult = SendCommand_1(ESC + "w925" + CR)
         WriteLine("Heating offset: ........... " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w926" + Chr(13))
+        sResult = SendCommand_1(ESC + "w926" + CR)
         WriteLine("U(Ref) Stepper FP: ........ " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w927" + Chr(13))
+        sResult = SendCommand_1(ESC + "w927" + CR)
         WriteLine("U(Ref) Stepper HP: ........ " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w928" + Chr(13))
+        sResult = SendCommand_1(ESC + "w928" + CR)
         WriteLine("U(Ref) DC-forward: ........ " + sResult)
     End Sub
 
@@ -243,13 +243,13 @@ Module Parameterlist
         WriteLine("Sensors:")
         WriteLine("-------")
         Dim sResult As String
-        sResult = SendCommand_1("" + Chr(27) + "w931" + Chr(13))
+        sResult = SendCommand_1(ESC + "w931" + CR)
         WriteLine("Sensor LS1: ............... " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w932" + Chr(13))
+        sResult = SendCommand_1(ESC + "w932" + CR)
         WriteLine("Sensor LS2: ............... " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w933" + Chr(13))
+        sResult = SendCommand_1(ESC + "w933" + CR)
         WriteLine("Sensor LS3: ............... " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w934" + Chr(13))
+        sResult = SendCommand_1(ESC + "w934" + CR)
         WriteLine("Sensor INDEX: ............. " + sResult)
     End Sub
 
@@ -258,51 +258,51 @@ Module Parameterlist
         WriteLine("System:")
         WriteLine("------")
         Dim sResult, sResult2, sResult3, sResult4 As String
-        sResult = SendCommand_1("" + Chr(27) + "w952" + Chr(13))
+        sResult = SendCommand_1(ESC + "w952" + CR)
         ' "+" marks a present setup or macro. For EEPROM the meaning is reversed: "+" means
         ' erased.
         If sResult = "+" Then
             WriteLine("Setup: .................... okay")
         Else : WriteLine("Setup: .................... not available")
         End If
-        sResult = SendCommand_1("" + Chr(27) + "w951" + Chr(13))
+        sResult = SendCommand_1(ESC + "w951" + CR)
         If sResult = "+" Then
             WriteLine("Macro: .................... okay")
         Else : WriteLine("Macro: .................... not available")
         End If
-        sResult = SendCommand_1("" + Chr(27) + "w953" + Chr(13))
+        sResult = SendCommand_1(ESC + "w953" + CR)
         If sResult = "+" Then
             WriteLine("EEPROM: ................... erased")
         Else : WriteLine("EEPROM: ................... okay")
         End If
-        sResult = SendCommand_1("" + Chr(27) + "y8a" + Chr(13))
+        sResult = SendCommand_1(ESC + "y8a" + CR)
         WriteLine("Nameplate board: .......... " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "y8b" + Chr(13))
+        sResult = SendCommand_1(ESC + "y8b" + CR)
         WriteLine("Nameplate device: ......... " + sResult)
         ' Counters are read four at a time and printed separated by spaces. A counter that does
         ' not answer shows "?".
-        sResult = SendCommand_1("" + Chr(27) + "w961" + Chr(13))
-        sResult2 = SendCommand_1("" + Chr(27) + "w962" + Chr(13))
-        sResult3 = SendCommand_1("" + Chr(27) + "w963" + Chr(13))
-        sResult4 = SendCommand_1("" + Chr(27) + "w964" + Chr(13))
+        sResult = SendCommand_1(ESC + "w961" + CR)
+        sResult2 = SendCommand_1(ESC + "w962" + CR)
+        sResult3 = SendCommand_1(ESC + "w963" + CR)
+        sResult4 = SendCommand_1(ESC + "w964" + CR)
         WriteLine("Counter 1-4: .............. " + sResult + " " + sResult2 + " " + sResult3 + " " + sResult4)
-        sResult = SendCommand_1("" + Chr(27) + "w965" + Chr(13))
-        sResult2 = SendCommand_1("" + Chr(27) + "w966" + Chr(13))
-        sResult3 = SendCommand_1("" + Chr(27) + "w967" + Chr(13))
-        sResult4 = SendCommand_1("" + Chr(27) + "w968" + Chr(13))
+        sResult = SendCommand_1(ESC + "w965" + CR)
+        sResult2 = SendCommand_1(ESC + "w966" + CR)
+        sResult3 = SendCommand_1(ESC + "w967" + CR)
+        sResult4 = SendCommand_1(ESC + "w968" + CR)
         WriteLine("Counter 5-8: .............. " + sResult + " " + sResult2 + " " + sResult3 + " " + sResult4)
-        sResult = SendCommand_1("" + Chr(27) + "w959" + Chr(13))
+        sResult = SendCommand_1(ESC + "w959" + CR)
         ' If the reply is neither "1" nor "0", no RDK1 module line is written.
         If sResult = "1" Then
             WriteLine("RDK1 module: .............. on")
         ElseIf sResult = "0" Then
             WriteLine("RDK1 module: .............. off")
         End If
-        sResult = SendCommand_1("" + Chr(27) + "w956" + Chr(13))
+        sResult = SendCommand_1(ESC + "w956" + CR)
         WriteLine("RDK1 address: ............. " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w957" + Chr(13))
+        sResult = SendCommand_1(ESC + "w957" + CR)
         WriteLine("Tag identification: ....... " + sResult)
-        sResult = SendCommand_1("" + Chr(27) + "w958" + Chr(13))
+        sResult = SendCommand_1(ESC + "w958" + CR)
         WriteLine("Tag fault tolerance: ...... " + sResult)
     End Sub
 

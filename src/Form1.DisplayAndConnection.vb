@@ -426,13 +426,13 @@ Partial Public Class Form1
             ' The remote file's leading characters are compared as text; any mismatch counts as a
             ' newer version.
             If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
-            Dim request_1 As String = "ftp://vendor.example/winControl/LamiControl/VersionNew.txt"
-            Dim requestFTP_1 As System.Net.WebClient = New System.Net.WebClient()
-            requestFTP_1.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
+            Dim request As String = "ftp://vendor.example/winControl/LamiControl/VersionNew.txt"
+            Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
+            requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
             Dim newVersionBez, newVersion As String
-            Dim reader_1 As New IO.StreamReader(requestFTP_1.OpenRead(request_1))
-            newVersion = reader_1.ReadToEnd
-            reader_1.Close()
+            Dim reader As New IO.StreamReader(requestFTP.OpenRead(request))
+            newVersion = reader.ReadToEnd
+            reader.Close()
             ' Only the first 17 characters of the remote file are compared with
             ' Form6_LC.sActFilename, so a trailing line break in the file does not count as a
             ' difference.

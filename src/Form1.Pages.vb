@@ -992,7 +992,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub cmdRefresh_Click(sender As Object, e As EventArgs) Handles cmdRefresh.Click
         boTasteRefresh = True
-        CType(MenuStrip1.Items("menu" + sMenuPosition), ToolStripMenuItem).PerformClick()
+        MenuStrip1.Items("menu" + sMenuPosition).PerformClick()
     End Sub
 
     ''' <summary>

@@ -419,7 +419,7 @@ Public Class Form5_FW
             Select Case WaitNextChar()
                 Case XON
                     xOKReceived = True
-                    SendLineToBootloader(FileLines(LineNumber).ToString)
+                    SendLineToBootloader(FileLines(LineNumber))
                 Case XOFF
                     xOKReceived = False
                 Case LINE_COMPLETE_CHAR
@@ -434,7 +434,7 @@ Public Class Form5_FW
 
                     Application.DoEvents()
 
-                    If xOKReceived Then SendLineToBootloader(FileLines(LineNumber).ToString)
+                    If xOKReceived Then SendLineToBootloader(FileLines(LineNumber))
                 Case CS_ERROR_CHAR
                     txtStatus.ForeColor = Color.Red
                     txtStatus.Text = "Checksum Error at Line " & LineNumber
@@ -484,25 +484,19 @@ Public Class Form5_FW
 
     Function SendLineToBootloader(Message As String) As String
         ' Sends required information for programming
-        Dim answeredValue As String
-
         'Clear input buffer
         Form1.SerialPort1.DiscardInBuffer()
         'Send command
         Form1.SerialPort1.Write(Message)
 
-        answeredValue = "0"
-        Return answeredValue
+        Return "0"
 
     End Function
 
     Function WaitNextChar() As Byte
         ' Waits for one character from the bootloader
-        Dim ByteOrErrorChar As Byte
-
         Try
-            ByteOrErrorChar = Form1.SerialPort1.ReadByte
-            Return ByteOrErrorChar
+            Return Form1.SerialPort1.ReadByte
         Catch ex As Exception
             Return TIMEOUT_CHAR
         End Try

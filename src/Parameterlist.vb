@@ -46,23 +46,23 @@ Module Parameterlist
         sFirmware = SendCommand_1(ESC + "!v" + CR)
 
         ' Chooses the first line of the file using the same flag order as the upload below.
-        Dim ParaList1() As String = {"Unknown device protocol"}
+        Dim ParaList() As String = {"Unknown device protocol"}
         If Form1._LXS_VERSION Then
-            ParaList1 = {"LXS device protocol"}
+            ParaList = {"LXS device protocol"}
         ElseIf Form1._L006_VERSION Then
-            ParaList1 = {"L006 device protocol"}
+            ParaList = {"L006 device protocol"}
         ElseIf Form1._L201_VERSION And Not Form1._CL50_VERSION Then
-            ParaList1 = {"L201 device protocol"}
+            ParaList = {"L201 device protocol"}
         ElseIf Form1._L201_VERSION And Form1._CL50_VERSION Then
-            ParaList1 = {"CL50 device protocol"}
+            ParaList = {"CL50 device protocol"}
         End If
 
         Try
             ' Opened without append, so an existing report with the same name is replaced. If the
             ' file cannot be created, the method returns before any section is queried.
-            Using outputFile2 As New StreamWriter(sPath + Convert.ToString("\") + sFilename + ".txt")
-                For Each line2 In ParaList1
-                    outputFile2.WriteLine(line2)
+            Using outputFile As New StreamWriter(sPath + "\" + sFilename + ".txt")
+                For Each line In ParaList
+                    outputFile.WriteLine(line)
                 Next
             End Using
         Catch ex As Exception
@@ -116,8 +116,8 @@ Module Parameterlist
     ''' Appends one line to the current report and creates the file if it does not exist.
     ''' </summary>
     Sub WriteLine(sNextLine As String)
-        Using outputFile2 As New StreamWriter(sPath + Convert.ToString("\") + sFilename + ".txt", True)
-            outputFile2.WriteLine(sNextLine)
+        Using outputFile As New StreamWriter(sPath + "\" + sFilename + ".txt", True)
+            outputFile.WriteLine(sNextLine)
         End Using
     End Sub
 

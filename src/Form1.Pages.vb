@@ -742,10 +742,10 @@ Partial Public Class Form1
         SetFieldColor(Color.Black)
 
         Try
-            ReadSensor("w931", numUrefTSensorLS1, txtRSensorLS1, sUrefSensorLS1, sUrefTSensorLS1, sUrefRSensorLS1)
-            ReadSensor("w932", numUrefTSensorLS2, txtRSensorLS2, sUrefSensorLS2, sUrefTSensorLS2, sUrefRSensorLS2)
-            ReadSensor("w933", numUrefTSensorLS3, txtRSensorLS3, sUrefSensorLS3, sUrefTSensorLS3, sUrefRSensorLS3)
-            ReadSensor("w934", numUrefTSensorINDEX, txtRSensorINDEX, sUrefSensorINDEX, sUrefTSensorINDEX, sUrefRSensorINDEX)
+            ReadSensor("w931", numUrefTSensorLS1, txtRSensorLS1, sUrefSensorLS1, decUrefTSensorLS1, decUrefRSensorLS1)
+            ReadSensor("w932", numUrefTSensorLS2, txtRSensorLS2, sUrefSensorLS2, decUrefTSensorLS2, decUrefRSensorLS2)
+            ReadSensor("w933", numUrefTSensorLS3, txtRSensorLS3, sUrefSensorLS3, decUrefTSensorLS3, decUrefRSensorLS3)
+            ReadSensor("w934", numUrefTSensorINDEX, txtRSensorINDEX, sUrefSensorINDEX, decUrefTSensorINDEX, decUrefRSensorINDEX)
         Catch ex As Exception
             labMessage.ForeColor = Color.Red : labMessage.Text = "+++ one or more parameter not in valid area +++"
         End Try
@@ -801,22 +801,22 @@ Partial Public Class Form1
     ''' Go reads the light barrier and the status bits anew.
     ''' </summary>
     Private Sub cmdGoSensorLS1_Click(sender As Object, e As EventArgs) Handles cmdGoSensorLS1.Click
-        ReadSensor("w931", numUrefTSensorLS1, txtRSensorLS1, sUrefSensorLS1, sUrefTSensorLS1, sUrefRSensorLS1)
+        ReadSensor("w931", numUrefTSensorLS1, txtRSensorLS1, sUrefSensorLS1, decUrefTSensorLS1, decUrefRSensorLS1)
         ReadSensorStatus()
     End Sub
 
     Private Sub cmdGoSensorLS2_Click(sender As Object, e As EventArgs) Handles cmdGoSensorLS2.Click
-        ReadSensor("w932", numUrefTSensorLS2, txtRSensorLS2, sUrefSensorLS2, sUrefTSensorLS2, sUrefRSensorLS2)
+        ReadSensor("w932", numUrefTSensorLS2, txtRSensorLS2, sUrefSensorLS2, decUrefTSensorLS2, decUrefRSensorLS2)
         ReadSensorStatus()
     End Sub
 
     Private Sub cmdGoSensorLS3_Click(sender As Object, e As EventArgs) Handles cmdGoSensorLS3.Click
-        ReadSensor("w933", numUrefTSensorLS3, txtRSensorLS3, sUrefSensorLS3, sUrefTSensorLS3, sUrefRSensorLS3)
+        ReadSensor("w933", numUrefTSensorLS3, txtRSensorLS3, sUrefSensorLS3, decUrefTSensorLS3, decUrefRSensorLS3)
         ReadSensorStatus()
     End Sub
 
     Private Sub cmdGoSensorINDEX_Click(sender As Object, e As EventArgs) Handles cmdGoSensorINDEX.Click
-        ReadSensor("w934", numUrefTSensorINDEX, txtRSensorINDEX, sUrefSensorINDEX, sUrefTSensorINDEX, sUrefRSensorINDEX)
+        ReadSensor("w934", numUrefTSensorINDEX, txtRSensorINDEX, sUrefSensorINDEX, decUrefTSensorINDEX, decUrefRSensorINDEX)
         ReadSensorStatus()
     End Sub
 #End Region

@@ -497,17 +497,17 @@ Partial Class Form1
     ''' the type of NumericUpDown.Value, so they pass to and from the numUrefTSensor controls
     ''' without parsing. They hold 0 until assigned.
     ''' </summary>
-    Private sUrefTSensorLS1 As Decimal
-    Private sUrefRSensorLS1 As Decimal
+    Private decUrefTSensorLS1 As Decimal
+    Private decUrefRSensorLS1 As Decimal
     Private sUrefSensorLS2 As String
-    Private sUrefTSensorLS2 As Decimal
-    Private sUrefRSensorLS2 As Decimal
+    Private decUrefTSensorLS2 As Decimal
+    Private decUrefRSensorLS2 As Decimal
     Private sUrefSensorLS3 As String
-    Private sUrefTSensorLS3 As Decimal
-    Private sUrefRSensorLS3 As Decimal
+    Private decUrefTSensorLS3 As Decimal
+    Private decUrefRSensorLS3 As Decimal
     Private sUrefSensorINDEX As String
-    Private sUrefTSensorINDEX As Decimal
-    Private sUrefRSensorINDEX As Decimal
+    Private decUrefTSensorINDEX As Decimal
+    Private decUrefRSensorINDEX As Decimal
     Private sStatusTypenschild As String
     Private sStatusMakro As String
     Private sStatusSetup As String

@@ -425,7 +425,7 @@ Partial Public Class Form1
         Try
             ' The remote file's leading characters are compared as text; any mismatch counts as a
             ' newer version.
-            If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
+            Ping_or_Throw("www.vendor.example")
             Dim request As String = "ftp://vendor.example/winControl/LamiControl/VersionNew.txt"
             Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
             requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
@@ -447,7 +447,7 @@ Partial Public Class Form1
 
         If _LXS_VERSION = True Then
             Try
-                If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
+                Ping_or_Throw("www.vendor.example")
                 Dim request As String = "ftp://vendor.example/winControl/LamiControl/LXS/VersionNew.txt"
                 Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
                 requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
@@ -472,7 +472,7 @@ Partial Public Class Form1
 
         If _L006_VERSION = True Then
             Try
-                If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
+                Ping_or_Throw("www.vendor.example")
                 Dim request As String = "ftp://vendor.example/winControl/LamiControl/L006/VersionNew.txt"
                 Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
                 requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
@@ -496,7 +496,7 @@ Partial Public Class Form1
         ' compared against the L201 version file.
         If _L201_VERSION = True And _CL50_VERSION = False Then
             Try
-                If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
+                Ping_or_Throw("www.vendor.example")
                 Dim request As String = "ftp://vendor.example/winControl/LamiControl/L201/VersionNew.txt"
                 Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
                 requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")
@@ -518,7 +518,7 @@ Partial Public Class Form1
 
         If _L201_VERSION = True And _CL50_VERSION = True Then
             Try
-                If Not My.Computer.Network.Ping("www.vendor.example") Then Throw New Net.NetworkInformation.PingException("www.vendor.example")
+                Ping_or_Throw("www.vendor.example")
                 Dim request As String = "ftp://vendor.example/winControl/LamiControl/CL50/VersionNew.txt"
                 Dim requestFTP As System.Net.WebClient = New System.Net.WebClient()
                 requestFTP.Credentials = New System.Net.NetworkCredential("<ftp-user>", "<ftp-password>")

@@ -87,7 +87,7 @@ Module Library
 
         Try
             ' A failed ping throws into the Catch below, so nothing is downloaded or uploaded.
-            If Not My.Computer.Network.Ping("www.device-service.example") Then Throw New Net.NetworkInformation.PingException("www.device-service.example")
+            Ping_or_Throw("www.device-service.example")
 
             ' Branch order picks the file. LXS is tested first. L201 with CL50 set goes to the
             ' CL50 log, L201 alone goes to the L201 log. If no flag matches, only an error message
@@ -184,13 +184,21 @@ Module Library
 
     End Sub
 
+    ''' <summary>
+    ''' A host that does not answer throws PingException, so the caller's Catch takes it as it takes
+    ''' any other network failure.
+    ''' </summary>
+    Public Sub Ping_or_Throw(ByVal sHost As String)
+        If Not My.Computer.Network.Ping(sHost) Then Throw New Net.NetworkInformation.PingException(sHost)
+    End Sub
+
     '  Ping server/ show error-msg/ restart
     '--------------------------------------
     Public Sub Ping_with_Restart()
         ' If the server does not answer, the whole application restarts once the message is
         ' closed. On failure, the caller does not simply carry on.
         Try
-            If Not My.Computer.Network.Ping("www.device-service.example") Then Throw New Net.NetworkInformation.PingException("www.device-service.example")
+            Ping_or_Throw("www.device-service.example")
         Catch ex As Exception
             MessageBox.Show("+++ No access to server +++", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Application.Restart()

@@ -34,7 +34,7 @@ Module Parameterlist
         End If
 
         Try
-            If Not My.Computer.Network.Ping("www.device-service.example") Then Throw New Net.NetworkInformation.PingException("www.device-service.example")
+            Ping_or_Throw("www.device-service.example")
         Catch ex As Exception
             MessageBox.Show("+++ No access to server +++", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -88,7 +88,7 @@ Module Parameterlist
         Try
             ' If the ping fails, the upload is skipped and the local file stays in the chosen
             ' folder.
-            If Not My.Computer.Network.Ping("www.device-service.example") Then Throw New Net.NetworkInformation.PingException("www.device-service.example")
+            Ping_or_Throw("www.device-service.example")
             If Form1._LXS_VERSION Then
                 ' The local report is uploaded under the same name to the model's TestProtocol
                 ' folder. The success message is shown only after UploadFile has returned.

@@ -56,8 +56,8 @@ Public Class ControlExampleTests
                    Assert.Equal(2, Ui.Received("L201").Count(Function(l) l = "<esc>K04;1<cr>"))
                    Assert.Equal(4, Ui.Received("L201").Count(Function(l) l = "card"))
                    Assert.Contains("<esc>K02;3<cr>", Ui.Received("L201"))
-                   Library.SendCommand_1(Chr(27) & "K80;0" & Chr(13))
-                   Library.SendCommand_1(Chr(27) & "K02;0" & Chr(13))
+                   Library.SendCommand_1(Library.ESC & "K80;0" & Library.CR)
+                   Library.SendCommand_1(Library.ESC & "K02;0" & Library.CR)
                End Sub)
     End Sub
 
@@ -76,7 +76,7 @@ Public Class ControlExampleTests
                    Assert.Contains("<esc>RB<cr>", Ui.Received("CL50"))
                    Assert.Contains("card", Ui.Received("CL50"))
                    Assert.Contains("start example 2" & vbCrLf & "<esc>K80;1<cr>" & vbCrLf & "<esc>RB<cr>" & vbCrLf, f.txtMonitor.Text)
-                   Library.SendCommand_1(Chr(27) & "K80;0" & Chr(13))
+                   Library.SendCommand_1(Library.ESC & "K80;0" & Library.CR)
                End Sub)
     End Sub
 

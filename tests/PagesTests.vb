@@ -12,7 +12,7 @@ Public Class PagesTests
                    Assert.EndsWith("<esc>T140<cr>" & vbCrLf, f.txtMonitor.Text)
                    Assert.True(f.cmdSave.Enabled)
                    Assert.Equal(Color.Blue, f.cmdSave.ForeColor)
-                   Library.SendCommand_1(Chr(27) & "w99G;9" & Chr(13))
+                   Library.SendCommand_1(Library.ESC & "w99G;9" & Library.CR)
                    f.cmdRefresh.PerformClick()
                    Assert.Equal(140D, f.numTemperature.Value)
                    Assert.Equal(9D, f.numLaminationSpeed.Value)
@@ -115,10 +115,10 @@ Public Class PagesTests
     Public Sub SetupPage_AnswerOutOfTheControlsRange_SaysNotInValidArea()
         Ui.Run(Sub()
                    Dim f = Ui.Connect("OLM", service:=True)
-                   Library.SendCommand_1(Chr(27) & "w923;70000" & Chr(13))
+                   Library.SendCommand_1(Library.ESC & "w923;70000" & Library.CR)
                    f.menuSetup.PerformClick()
                    Assert.Equal("+++ one or more parameter not in valid area +++", f.labMessage.Text)
-                   Library.SendCommand_1(Chr(27) & "w923;10" & Chr(13))
+                   Library.SendCommand_1(Library.ESC & "w923;10" & Library.CR)
                End Sub)
     End Sub
 

@@ -4,7 +4,7 @@ Public Class ServicePagesTests
     Public Sub SensorsPage_ReadsEachLightBarrierAndItsStatusAndSendsANewTransmitterValue()
         Ui.Run(Sub()
                    Dim f = Ui.Connect("LXS", service:=True)
-                   Library.SendCommand_1(Chr(27) & "w916;1" & Chr(13))
+                   Library.SendCommand_1(Library.ESC & "w916;1" & Library.CR)
                    Try
                        f.SensorsToolStripMenuItem.PerformClick()
                        Assert.True(f.panSensors.Visible)
@@ -23,7 +23,7 @@ Public Class ServicePagesTests
                        Assert.True(f.cmdSave.Enabled)
                        f.numUrefTSensorLS2.Value = 2200
                    Finally
-                       Library.SendCommand_1(Chr(27) & "w916;0" & Chr(13))
+                       Library.SendCommand_1(Library.ESC & "w916;0" & Library.CR)
                    End Try
                End Sub)
     End Sub
